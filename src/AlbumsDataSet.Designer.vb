@@ -1152,3 +1152,19 @@ Public Class AlbumsDataSet
         End Property
     End Class
 End Class
+
+Namespace AlbumsDataSetTableAdapters
+    
+    '''<summary>
+    '''Reads and writes the ALBUMS table, keyed on Titre.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class ALBUMSTableAdapter
+        Inherits Global.Gestionnaire_de_Collection_TelneTec.CollectionTableAdapter
+        
+        Public Sub New()
+            MyBase.New("ALBUMS", "Titre")
+        End Sub
+    End Class
+End Namespace

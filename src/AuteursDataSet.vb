@@ -402,9 +402,9 @@ Public Class AuteursDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Friend Sub InitVars()
-            ' These names must match InitClass exactly, including the space and accents. A name
+            ' These names must match InitClass exactly, including the accents. A name
             ' that is not found leaves its field Nothing.
-            Me.columnNom_ou_Pseudo = MyBase.Columns("Nom ou Pseudo")
+            Me.columnNom_ou_Pseudo = MyBase.Columns("NOMouPseudo")
             Me.columnPrenom = MyBase.Columns("Prenom")
             Me.columnNaissance = MyBase.Columns("Naissance")
             Me.columnDécès = MyBase.Columns("Décès")
@@ -416,11 +416,11 @@ Public Class AuteursDataSet
             ' This is the only column whose name is not a valid identifier. The extended
             ' properties record that its row property is Nom_ou_Pseudo and its table property is
             ' Nom_ou_PseudoColumn.
-            Me.columnNom_ou_Pseudo = New Global.System.Data.DataColumn("Nom ou Pseudo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnNom_ou_Pseudo = New Global.System.Data.DataColumn("NOMouPseudo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             Me.columnNom_ou_Pseudo.ExtendedProperties.Add("Generator_ColumnPropNameInRow", "Nom_ou_Pseudo")
             Me.columnNom_ou_Pseudo.ExtendedProperties.Add("Generator_ColumnPropNameInTable", "Nom_ou_PseudoColumn")
             Me.columnNom_ou_Pseudo.ExtendedProperties.Add("Generator_ColumnVarNameInTable", "columnNom_ou_Pseudo")
-            Me.columnNom_ou_Pseudo.ExtendedProperties.Add("Generator_UserColumnName", "Nom ou Pseudo")
+            Me.columnNom_ou_Pseudo.ExtendedProperties.Add("Generator_UserColumnName", "NOMouPseudo")
             MyBase.Columns.Add(Me.columnNom_ou_Pseudo)
             Me.columnPrenom = New Global.System.Data.DataColumn("Prenom", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPrenom)
@@ -558,7 +558,7 @@ Public Class AuteursDataSet
                     ' be unknown.
                     Return CType(Me(Me.tableAUTEURS.Nom_ou_PseudoColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'Nom ou Pseudo' dans la table 'AUTEURS' est DBN"& _ 
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'NOMouPseudo' dans la table 'AUTEURS' est DBN"& _ 
                             "ull.", e)
                 End Try
             End Get
@@ -719,3 +719,19 @@ Public Class AuteursDataSet
         End Property
     End Class
 End Class
+
+Namespace AuteursDataSetTableAdapters
+    
+    '''<summary>
+    '''Reads and writes the AUTEURS table, keyed on NOMouPseudo.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class AUTEURSTableAdapter
+        Inherits Global.Gestionnaire_de_Collection_TelneTec.CollectionTableAdapter
+        
+        Public Sub New()
+            MyBase.New("AUTEURS", "NOMouPseudo")
+        End Sub
+    End Class
+End Namespace

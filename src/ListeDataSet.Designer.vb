@@ -733,3 +733,19 @@ Public Class ListeDataSet
         End Property
     End Class
 End Class
+
+Namespace ListeDataSetTableAdapters
+    
+    '''<summary>
+    '''Reads and writes the LISTE table, keyed on Titre.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class LISTETableAdapter
+        Inherits Global.Gestionnaire_de_Collection_TelneTec.CollectionTableAdapter
+        
+        Public Sub New()
+            MyBase.New("LISTE", "Titre")
+        End Sub
+    End Class
+End Namespace

@@ -804,3 +804,19 @@ Public Class ParaDataSet
         End Property
     End Class
 End Class
+
+Namespace ParaDataSetTableAdapters
+    
+    '''<summary>
+    '''Reads and writes the PARA table, keyed on IDPARA.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class PARATableAdapter
+        Inherits Global.Gestionnaire_de_Collection_TelneTec.CollectionTableAdapter
+        
+        Public Sub New()
+            MyBase.New("PARA", "IDPARA")
+        End Sub
+    End Class
+End Namespace

@@ -749,3 +749,19 @@ Public Class SeriesDataSet2
         End Property
     End Class
 End Class
+
+Namespace SeriesDataSet2TableAdapters
+    
+    '''<summary>
+    '''Reads and writes the SERIES table, keyed on Titre.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class SERIESTableAdapter
+        Inherits Global.Gestionnaire_de_Collection_TelneTec.CollectionTableAdapter
+        
+        Public Sub New()
+            MyBase.New("SERIES", "Titre")
+        End Sub
+    End Class
+End Namespace

@@ -19,8 +19,8 @@ Partial Class accueil
     Friend WithEvents TabAlbums As System.Windows.Forms.TabPage
     Friend WithEvents TabSeries As System.Windows.Forms.TabPage
     Friend WithEvents ListIMG_Screens As System.Windows.Forms.ImageList
-    Friend WithEvents SeriesDataSet As Gestionnaire_de_Collection_TelneTec.SeriesDataSet
-    Friend WithEvents SERIESTableAdapter As Gestionnaire_de_Collection_TelneTec.SeriesDataSetTableAdapters.SERIESTableAdapter
+    Friend WithEvents SeriesDataSet As Gestionnaire_de_Collection_TelneTec.SeriesDataSet2
+    Friend WithEvents SERIESTableAdapter As Gestionnaire_de_Collection_TelneTec.SeriesDataSet2TableAdapters.SERIESTableAdapter
     Friend WithEvents AuteursDataSet As Gestionnaire_de_Collection_TelneTec.AuteursDataSet
     Friend WithEvents view_series As System.Windows.Forms.DataGridView
     Friend WithEvents albums_label As System.Windows.Forms.Label
@@ -66,9 +66,9 @@ Partial Class accueil
     Friend WithEvents OutilsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FenêtreSQLToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GestionnaireDeLicenseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents AuteursDataSet4 As Gestionnaire_de_Collection_TelneTec.AuteursDataSet4
+    Friend WithEvents AuteursDataSet4 As Gestionnaire_de_Collection_TelneTec.AuteursDataSet
     Friend WithEvents AUTEURSBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents AUTEURSTableAdapter As Gestionnaire_de_Collection_TelneTec.AuteursDataSet4TableAdapters.AUTEURSTableAdapter
+    Friend WithEvents AUTEURSTableAdapter As Gestionnaire_de_Collection_TelneTec.AuteursDataSetTableAdapters.AUTEURSTableAdapter
     Friend WithEvents actualise As System.Windows.Forms.ToolStripButton
     Friend WithEvents recommandations_creation_album As System.Windows.Forms.Label
     Friend WithEvents copyright As System.Windows.Forms.Label
@@ -424,13 +424,13 @@ Partial Class accueil
     Friend WithEvents selec_photo As System.Windows.Forms.OpenFileDialog
     Friend WithEvents BaseCommuneToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OuvrirLeDossierDesPhotosParaBDToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents DessinateursDataSet As Gestionnaire_de_Collection_TelneTec.DessinateursDataSet
+    Friend WithEvents DessinateursDataSet As Gestionnaire_de_Collection_TelneTec.AuteursDataSet
     Friend WithEvents AUTEURSBindingSource1 As System.Windows.Forms.BindingSource
-    Friend WithEvents AUTEURSTableAdapter1 As Gestionnaire_de_Collection_TelneTec.DessinateursDataSetTableAdapters.AUTEURSTableAdapter
+    Friend WithEvents AUTEURSTableAdapter1 As Gestionnaire_de_Collection_TelneTec.AuteursDataSetTableAdapters.AUTEURSTableAdapter
     Friend WithEvents DessinateursDataSetBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents DessDataSet As Gestionnaire_de_Collection_TelneTec.DessDataSet
+    Friend WithEvents DessDataSet As Gestionnaire_de_Collection_TelneTec.AuteursDataSet
     Friend WithEvents AUTEURSBindingSource2 As System.Windows.Forms.BindingSource
-    Friend WithEvents AUTEURSTableAdapter2 As Gestionnaire_de_Collection_TelneTec.DessDataSetTableAdapters.AUTEURSTableAdapter
+    Friend WithEvents AUTEURSTableAdapter2 As Gestionnaire_de_Collection_TelneTec.AuteursDataSetTableAdapters.AUTEURSTableAdapter
     Friend WithEvents SérieDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents NumeroDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents TitreDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
@@ -653,7 +653,7 @@ Partial Class accueil
     Friend WithEvents DataGridViewTextBoxColumn34 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Panel24 As System.Windows.Forms.Panel
     Friend WithEvents AuteursDataSet4BindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents AuteursDataSet3 As Gestionnaire_de_Collection_TelneTec.AuteursDataSet3
+    Friend WithEvents AuteursDataSet3 As Gestionnaire_de_Collection_TelneTec.AuteursDataSet
     Friend WithEvents AuteursDataSet3BindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents DessDataSetBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents AUTEURSBindingSource4 As System.Windows.Forms.BindingSource

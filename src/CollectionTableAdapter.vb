@@ -60,15 +60,22 @@ Public MustInherit Class CollectionTableAdapter
             Dim update As New OleDbCommand("UPDATE [" & Me.tableName & "] SET " & String.Join(", ", written.ConvertAll(Function(c) "[" & c & "] = ?")) & " WHERE [" & Me.keyName & "] = ?", connection)
             Dim delete As New OleDbCommand("DELETE FROM [" & Me.tableName & "] WHERE [" & Me.keyName & "] = ?", connection)
             For Each column As String In written
-                insert.Parameters.Add(New OleDbParameter With {.SourceColumn = column})
-                update.Parameters.Add(New OleDbParameter With {.SourceColumn = column})
+                AddParameter(insert, column, DataRowVersion.Current)
+                AddParameter(update, column, DataRowVersion.Current)
             Next
-            update.Parameters.Add(New OleDbParameter With {.SourceColumn = Me.keyName, .SourceVersion = DataRowVersion.Original})
-            delete.Parameters.Add(New OleDbParameter With {.SourceColumn = Me.keyName, .SourceVersion = DataRowVersion.Original})
+            AddParameter(update, Me.keyName, DataRowVersion.Original)
+            AddParameter(delete, Me.keyName, DataRowVersion.Original)
             Me._adapter.InsertCommand = insert
             Me._adapter.UpdateCommand = update
             Me._adapter.DeleteCommand = delete
         End If
         Return Me._adapter
     End Function
+    
+    Private Shared Sub AddParameter(ByVal command As OleDbCommand, ByVal column As String, ByVal version As DataRowVersion)
+        Dim parameter = command.CreateParameter
+        parameter.SourceColumn = column
+        parameter.SourceVersion = version
+        command.Parameters.Add(parameter)
+    End Sub
 End Class

@@ -34,3 +34,18 @@ Public Class UserSession
         closer.Dispose()
     End Sub
 End Class
+
+''' <summary>
+''' A copy of the shipped empty database in a new folder, made the current directory and the
+''' DataDirectory, as the program's own folder is when it runs; the shipped file stays untouched.
+''' </summary>
+Public Class TestCollection
+    Public ReadOnly Folder As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+
+    Public Sub New()
+        IO.Directory.CreateDirectory(IO.Path.Combine(Folder, "Resources"))
+        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Resources", "Collection.mdb"), IO.Path.Combine(Folder, "Resources", "Collection.mdb"))
+        Environment.CurrentDirectory = Folder
+        AppDomain.CurrentDomain.SetData("DataDirectory", Folder)
+    End Sub
+End Class

@@ -1,0 +1,108 @@
+Imports System.Data
+Imports Mono.Data.Sqlite
+Imports Gestionnaire_de_Collection_TelneTec.AlbumsDataSetTableAdapters
+Imports Gestionnaire_de_Collection_TelneTec.AuteursDataSetTableAdapters
+Imports Gestionnaire_de_Collection_TelneTec.ListeDataSetTableAdapters
+Imports Gestionnaire_de_Collection_TelneTec.ParaDataSetTableAdapters
+Imports Gestionnaire_de_Collection_TelneTec.SeriesDataSet2TableAdapters
+
+Public Class DatabaseTests
+    Private ReadOnly collection As New TestCollection()
+
+    ' Reads what the database file holds, beside the program's own code.
+    Private Shared Function Stored(sql As String) As Object
+        Using connection As New SqliteConnection("Data Source=Resources/Collection.mdb")
+            connection.Open()
+            Return New SqliteCommand(sql, connection).ExecuteScalar()
+        End Using
+    End Function
+
+    Private Shared Sub Execute(sql As String)
+        ' The program's own OleDbConnection, whose name the framework's also has.
+        Dim type = GetType(accueil).Assembly.GetType("System.Data.OleDb.OleDbConnection")
+        Using connection = CType(Activator.CreateInstance(type, "Provider=Microsoft.Jet.OLEDB.4.0;Data Source = .\Resources\Collection.mdb"), Common.DbConnection)
+            connection.Open()
+            Dim command = connection.CreateCommand()
+            command.CommandText = sql
+            command.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AlbumsRoundTripThroughTheTableAdapter()
+        Dim adapter As New ALBUMSTableAdapter()
+        Dim written As New AlbumsDataSet()
+        For Each titre In {"L'Étoile mystérieuse", "Le Lotus bleu"}
+            Dim row = written.ALBUMS.NewALBUMSRow()
+            row.Titre = titre : row.Série = "Tintin" : row.Numero = 10 : row.PrixAchat = 12.5D
+            row.DateAchat = #12/14/2026# : row.DL = #3/1/1942# : row.NbPlanches = 62
+            written.ALBUMS.AddALBUMSRow(row)
+        Next
+        adapter.Update(written)
+        Assert.Equal("14/12/2026", Stored("SELECT DateAchat FROM ALBUMS WHERE Titre = 'Le Lotus bleu'"))
+        Assert.Equal(25D, CDec(Stored("SELECT SUM(PrixAchat) FROM ALBUMS")))
+
+        written.ALBUMS.FindByTitre("Le Lotus bleu").PrixAchat = 9.99D
+        written.ALBUMS.FindByTitre("L'Étoile mystérieuse").Delete()
+        adapter.Update(written)
+        Dim read As New AlbumsDataSet()
+        adapter.Fill(read.ALBUMS)
+        Dim album = Assert.Single(read.ALBUMS)
+        Assert.Equal({"Le Lotus bleu", "9,99", "14/12/2026", "62"}, {album.Titre, CStr(album.PrixAchat), album.DateAchat.ToShortDateString(), CStr(album.NbPlanches)})
+    End Sub
+
+    <Fact>
+    Public Sub OtherTablesRoundTripThroughTheirTableAdapters()
+        Dim series As New SeriesDataSet2()
+        series.SERIES.AddSERIESRow("Astérix", "Humour", True, False, False, True)
+        Dim auteurs As New AuteursDataSet()
+        auteurs.AUTEURS.AddAUTEURSRow("Hergé", "Georges", #5/22/1907#, #3/3/1983#, "Dessinateur et Scénariste")
+        Dim liste As New ListeDataSet()
+        liste.LISTE.AddLISTERow("Blake et Mortimer", "3", "La Marque jaune", "01/06/2027", 15.95D, "Paris", "", "")
+        Dim para As New ParaDataSet()
+        para.PARA.AddPARARow("Tintin", "Fusée lunaire", "Moulinsart", "01/01/2020", "02/02/2021", "Bruxelles", 120.5D, 150D, ".\Photos\noimage.jpg")
+        Call New SERIESTableAdapter().Update(series)
+        Call New AUTEURSTableAdapter().Update(auteurs)
+        Call New LISTETableAdapter().Update(liste)
+        Call New PARATableAdapter().Update(para)
+
+        Dim readSeries As New SeriesDataSet2(), readAuteurs As New AuteursDataSet(), readListe As New ListeDataSet(), readPara As New ParaDataSet()
+        Call New SERIESTableAdapter().Fill(readSeries.SERIES)
+        Call New AUTEURSTableAdapter().Fill(readAuteurs.AUTEURS)
+        Call New LISTETableAdapter().Fill(readListe.LISTE)
+        Call New PARATableAdapter().Fill(readPara.PARA)
+        Dim serie As SeriesDataSet2.SERIESRow = readSeries.SERIES(0)
+        Assert.Equal({True, False, False, True}, {serie.Complète, serie.EnCours, serie.Finie, serie.OneShot})
+        Assert.Equal(#3/3/1983#, readAuteurs.AUTEURS(0).Décès)
+        Assert.Equal("Hergé", readAuteurs.AUTEURS(0).Nom_ou_Pseudo)
+        Assert.Equal(15.95D, readListe.LISTE(0).Prix)
+        Assert.Equal("Fusée lunaire", readPara.PARA(0).Nom)
+        Assert.Equal(1, readPara.PARA(0).IDPARA)
+    End Sub
+
+    <Fact>
+    Public Sub TextWrittenIntoTypedColumnsIsStoredAsJetWould()
+        Execute("INSERT INTO PARA (Série, Nom, PrixAchat, Cote) VALUES('Tintin', 'Buste', '12,50', '7')")
+        Execute("INSERT INTO SERIES VALUES('Spirou', ' ', '1', '0', 'True', '0')")
+        Assert.Equal(19.5, CDbl(Stored("SELECT SUM(PrixAchat) + SUM(Cote) FROM PARA")))
+        Assert.Equal(2L, Stored("SELECT Complète + Finie FROM SERIES"))
+        Assert.ThrowsAny(Of Exception)(Sub() Execute("INSERT INTO ALBUMS (Titre, DateAchat) VALUES('Gaston', 'hier')"))
+        Assert.Equal(0L, Stored("SELECT COUNT(*) FROM ALBUMS"))
+    End Sub
+
+    <Fact>
+    Public Sub CreatingASeriesFromItsTabWritesTheDatabase()
+        Using window As New accueil(), session As New UserSession()
+            window.Show()
+            window.choose_titre_serie.Text = "Les Tuniques bleues"
+            window.choose_genre_serie.Text = "Humour"
+            window.serie_encours.Checked = True
+            UserSession.Raise(window.create_serie, "Click")
+            Assert.Equal({"Série ajoutée!"}, session.Messages)
+            Dim serie As SeriesDataSet2.SERIESRow = window.SeriesDataSet2.SERIES(0)
+            Assert.Equal({"Les Tuniques bleues", "Humour"}, {serie.Titre, serie.Style})
+            Assert.Equal({False, True, False, False}, {serie.Complète, serie.EnCours, serie.Finie, serie.OneShot})
+            Assert.Equal("1 Séries présentes dans la Collection", window.nbr_series_view.Text)
+        End Using
+    End Sub
+End Class

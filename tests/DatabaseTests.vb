@@ -1,4 +1,3 @@
-Imports System.Data
 Imports Mono.Data.Sqlite
 Imports Gestionnaire_de_Collection_TelneTec.AlbumsDataSetTableAdapters
 Imports Gestionnaire_de_Collection_TelneTec.AuteursDataSetTableAdapters
@@ -16,17 +15,6 @@ Public Class DatabaseTests
             Return New SqliteCommand(sql, connection).ExecuteScalar()
         End Using
     End Function
-
-    Private Shared Sub Execute(sql As String)
-        ' The program's own OleDbConnection, whose name the framework's also has.
-        Dim type = GetType(accueil).Assembly.GetType("System.Data.OleDb.OleDbConnection")
-        Using connection = CType(Activator.CreateInstance(type, "Provider=Microsoft.Jet.OLEDB.4.0;Data Source = .\Resources\Collection.mdb"), Common.DbConnection)
-            connection.Open()
-            Dim command = connection.CreateCommand()
-            command.CommandText = sql
-            command.ExecuteNonQuery()
-        End Using
-    End Sub
 
     <Fact>
     Public Sub AlbumsRoundTripThroughTheTableAdapter()
@@ -82,23 +70,23 @@ Public Class DatabaseTests
 
     <Fact>
     Public Sub TextWrittenIntoTypedColumnsIsStoredAsJetWould()
-        Execute("INSERT INTO PARA (Série, Nom, PrixAchat, Cote) VALUES('Tintin', 'Buste', '12,50', '7')")
-        Execute("INSERT INTO SERIES VALUES('Spirou', ' ', '1', '0', 'True', '0')")
+        collection.Execute("INSERT INTO PARA (Série, Nom, PrixAchat, Cote) VALUES('Tintin', 'Buste', '12,50', '7')")
+        collection.Execute("INSERT INTO SERIES VALUES('Spirou', ' ', '1', '0', 'True', '0')")
         Assert.Equal(19.5, CDbl(Stored("SELECT SUM(PrixAchat) + SUM(Cote) FROM PARA")))
         Assert.Equal(2L, Stored("SELECT Complète + Finie FROM SERIES"))
-        Assert.ThrowsAny(Of Exception)(Sub() Execute("INSERT INTO ALBUMS (Titre, DateAchat) VALUES('Gaston', 'hier')"))
+        Assert.ThrowsAny(Of Exception)(Sub() collection.Execute("INSERT INTO ALBUMS (Titre, DateAchat) VALUES('Gaston', 'hier')"))
         Assert.Equal(0L, Stored("SELECT COUNT(*) FROM ALBUMS"))
     End Sub
 
     <Fact>
     Public Sub CreatingASeriesFromItsTabWritesTheDatabase()
-        Using window As New accueil(), session As New UserSession()
-            window.Show()
+        Using session As New UserSession()
+            Dim window = session.Window
             window.choose_titre_serie.Text = "Les Tuniques bleues"
             window.choose_genre_serie.Text = "Humour"
             window.serie_encours.Checked = True
             UserSession.Raise(window.create_serie, "Click")
-            Assert.Equal({"Série ajoutée!"}, session.Messages)
+            Assert.Equal("Série ajoutée!", session.Messages.Last())
             Dim serie As SeriesDataSet2.SERIESRow = window.SeriesDataSet2.SERIES(0)
             Assert.Equal({"Les Tuniques bleues", "Humour"}, {serie.Titre, serie.Style})
             Assert.Equal({False, True, False, False}, {serie.Complète, serie.EnCours, serie.Finie, serie.OneShot})

@@ -1,21 +1,36 @@
+Imports System.Data
 Imports System.Reflection
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Runs a job as a user does: raises a control's event through its own On... method, and, while
-''' the session lasts, closes each message box the job shows with Answer and records its text.
+''' A user's session on a fresh copy of the collection: opens the main window the way the start
+''' does, raises a control's event through its own On... method, and, while it lasts, closes each
+''' message box the job shows with Answer and records its text.
 ''' </summary>
 Public Class UserSession
     Implements IDisposable
 
+    Public ReadOnly Collection As New TestCollection()
     Public ReadOnly Messages As New List(Of String)
     Public Answer As DialogResult = DialogResult.OK
     Private WithEvents closer As New Timer With {.Interval = 50}
+    Private opened As accueil
 
     Public Sub New()
         closer.Start()
     End Sub
+
+    ''' <summary>The main window, opened (and its Load run) on first use.</summary>
+    Public ReadOnly Property Window As accueil
+        Get
+            If opened Is Nothing Then
+                opened = New accueil()
+                opened.Show()
+            End If
+            Return opened
+        End Get
+    End Property
 
     Public Shared Sub Raise(target As Object, eventName As String, Optional e As EventArgs = Nothing)
         Dim handler = target.GetType().GetMethods(BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).
@@ -31,6 +46,7 @@ Public Class UserSession
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        opened?.Dispose()
         closer.Dispose()
     End Sub
 End Class
@@ -48,4 +64,15 @@ Public Class TestCollection
         Environment.CurrentDirectory = Folder
         AppDomain.CurrentDomain.SetData("DataDirectory", Folder)
     End Sub
+
+    ''' <summary>Runs SQL through the program's own OleDbConnection, whose name the framework's also has.</summary>
+    Public Function Execute(sql As String) As Object
+        Dim type = GetType(accueil).Assembly.GetType("System.Data.OleDb.OleDbConnection")
+        Using connection = CType(Activator.CreateInstance(type, "Provider=Microsoft.Jet.OLEDB.4.0;Data Source = .\Resources\Collection.mdb"), Common.DbConnection)
+            connection.Open()
+            Dim command = connection.CreateCommand()
+            command.CommandText = sql
+            Return If(sql.StartsWith("SELECT"), command.ExecuteScalar(), command.ExecuteNonQuery())
+        End Using
+    End Function
 End Class

@@ -1,0 +1,29 @@
+Public Class ExplorerTests
+
+    ''' <summary>Raises the event and returns what the program then asked explorer to open.</summary>
+    Private Shared Function Opened(target As Object, Optional eventName As String = "Click") As String
+        Dim log = IO.Path.GetTempFileName()
+        Environment.SetEnvironmentVariable("EXPLORER_LOG", log)
+        UserSession.Raise(target, eventName)
+        Dim waited = Stopwatch.StartNew()
+        While New IO.FileInfo(log).Length = 0 AndAlso waited.ElapsedMilliseconds < 5000
+            Threading.Thread.Sleep(50)
+        End While
+        Return IO.File.ReadAllText(log).TrimEnd()
+    End Function
+
+    <Fact>
+    Public Sub FoldersMailAndWebPagesOpenInExplorer()
+        Using session As New UserSession()
+            Dim w = session.Window
+            Assert.Equal(".\Scans", Opened(w.scan_open))
+            Assert.Equal(".\Scans", Opened(w.OuvrirLeDossierDesCouverturesDalbumsToolStripMenuItem))
+            Assert.Equal(".\Resources", Opened(w.OuvrirLeDossierDeLaBaseDeDonnéesToolStripMenuItem))
+            Assert.Equal(".\Photos", Opened(w.OuvrirLeDossierDesPhotosParaBDToolStripMenuItem))
+            Assert.Equal(".\Photos", Opened(w.open_photos_folder))
+            Assert.Equal("http://www.google.fr", Opened(w.liste_open_internet))
+            Assert.Equal("mailto:contact@bulles-base.example?subject=A propos de GestiBulles", Opened(w.MailToolStripMenuItem))
+            Assert.Equal("http://www.collection-base.example/base", Opened(w.LaBaseCommuneSurLeWebToolStripMenuItem))
+        End Using
+    End Sub
+End Class

@@ -5,7 +5,7 @@ Partial Public Class accueil
     ''' Deletes the album whose title is the current cell, resets the album form to its defaults,
     ''' and refreshes the grid and the album count.
     ''' </summary>
-    Private Sub supp_album_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles supp_album.Click
+    Private Sub supp_album_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles supp_album.Click, SupprimerUnAlbumDeLaCollectionToolStripMenuItem.Click
         Dim item_selected As String = view_collec.CurrentCell.Value
         Dim colone_select = view_collec.CurrentCell.ColumnIndex
 
@@ -239,7 +239,9 @@ Partial Public Class accueil
             scan_of_album = ExequerScan.ExecuteScalar
             ' Scan holds the path of the cover image. Image.FromFile keeps that file open until
             ' the Image is disposed, so the file cannot be replaced or deleted while it is loaded.
-            couv.Image = Image.FromFile("" & scan_of_album & "")
+            ' The stored path is a Windows one (.\Photos\noimage.jpg); its separators are made this
+            ' system's, which GDI+ needs to find the file under Mono.
+            couv.Image = Image.FromFile(("" & scan_of_album & "").Replace("\", IO.Path.DirectorySeparatorChar))
             perso1_of_album = ExequerPerso1.ExecuteScalar
             perso2_of_album = exequerPerso2.ExecuteScalar
             perso3_of_album = ExequerPerso3.ExecuteScalar
@@ -322,6 +324,68 @@ Partial Public Class accueil
             choose_perso3.Text = ""
 
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Adds the album of the form to the collection. As in modif_album_Click, a series, scenarist or
+    ''' artist not yet in SERIES or AUTEURS is added first. The cover starts as the blank picture.
+    ''' </summary>
+    Private Sub create_album_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles create_album.Click
+        Dim serie As String = choose_serie.Text
+        Dim numero As String = choose_numero.Text
+        Dim titre As String = choose_titre.Text
+        Dim scenariste As String = choose_scenarist.Text
+        Dim dessinateur As String = choose_dessinateur.Text
+        Dim dl As String = choose_dl.Text
+        Dim edition As String = choose_edition.Text
+        Dim prix As String = choose_price.Text
+        Dim date_achat As String = choose_date.Text
+        Dim planches As String = choose_nbplanches.Text
+        Dim cote As String = choose_cote.Text
+        Dim style As String = choose_style.Text
+
+        ' The fields marked * on the form.
+        If serie = "" Or numero = "" Or titre = "" Or scenariste = "" Or dessinateur = "" Or dl = "" Or edition = "" Or prix = "" Or date_achat = "" Or planches = "" Or cote = "" Then
+            MsgBox("Vous devez remplir tous les champs marqués d'une étoile (*) pour créer cet album!", MsgBoxStyle.Critical)
+            Exit Sub
+        End If
+
+        Dim accescollillu As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source = .\Resources\Collection.mdb")
+        accescollillu.Open()
+        Dim check_serie As New OleDb.OleDbCommand("SELECT Titre FROM SERIES WHERE Titre=?", accescollillu)
+        check_serie.Parameters.AddWithValue("?", serie)
+        If check_serie.ExecuteScalar Is Nothing Then
+            Dim add_serie As New OleDb.OleDbCommand("INSERT INTO SERIES VALUES(?,?,'0','0','0','0')", accescollillu)
+            add_serie.Parameters.AddWithValue("?", serie)
+            add_serie.Parameters.AddWithValue("?", style)
+            add_serie.ExecuteNonQuery()
+        End If
+        For Each auteur In {({scenariste, "Scénariste"}), ({dessinateur, "Dessinateur"})}
+            Dim check_auteur As New OleDb.OleDbCommand("SELECT NOMouPseudo FROM AUTEURS WHERE NOMouPseudo=?", accescollillu)
+            check_auteur.Parameters.AddWithValue("?", auteur(0))
+            If check_auteur.ExecuteScalar Is Nothing Then
+                Dim add_auteur As New OleDb.OleDbCommand("INSERT INTO AUTEURS VALUES(?, '<indeterminé>' , '01/01/9999' , '01/01/9999' , ?)", accescollillu)
+                add_auteur.Parameters.AddWithValue("?", auteur(0))
+                add_auteur.Parameters.AddWithValue("?", auteur(1))
+                add_auteur.ExecuteNonQuery()
+            End If
+        Next
+
+        ' No column list: the values follow the ALBUMS column order, Scan last.
+        Dim add_album As New OleDb.OleDbCommand("INSERT INTO ALBUMS VALUES(?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)", accescollillu)
+        For Each valeur In {serie, numero, titre, scenariste, dessinateur, dl, edition, prix, date_achat, choose_lieu.Text, choose_editor.Text, choose_collection.Text, planches, cote, style, choose_com.Text, choose_perso1.Text, choose_perso2.Text, choose_perso3.Text, ".\Photos\noimage.jpg"}
+            add_album.Parameters.AddWithValue("?", valeur)
+        Next
+        add_album.ExecuteNonQuery()
+        Dim NbAlbToShow As Integer = New OleDb.OleDbCommand("SELECT COUNT(*) FROM ALBUMS", accescollillu).ExecuteScalar()
+        accescollillu.Close()
+        nbr_albums_view.Text = NbAlbToShow & " Albums dans la Collection"
+
+        AlbumsToolStripMenuItem_Click(sender, e)
+        ALBUMSTableAdapter.Update(AlbumsDataSet)
+        ALBUMSTableAdapter.Fill(AlbumsDataSet.ALBUMS)
+        view_collec.Update()
+        MsgBox("Album ajouté à la Collection avec succès!", MsgBoxStyle.Information)
     End Sub
 
     ''' <summary>

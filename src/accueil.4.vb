@@ -675,7 +675,7 @@ Partial Public Class accueil
             adress_couv.Text = Adresse
             ' The UPDATE has already run before the preview is loaded. A missing or unreadable
             ' file throws here with the path already saved.
-            couv.Image = System.Drawing.Bitmap.FromFile("" & Adresse & "")
+            couv.Image = System.Drawing.Bitmap.FromFile(("" & Adresse & "").Replace("\", IO.Path.DirectorySeparatorChar))
 
 
             MsgBox("Image correctement associée!", MsgBoxStyle.Information)
@@ -707,7 +707,7 @@ Partial Public Class accueil
         Shell("explorer .\Scans")
     End Sub
 
-    Private Sub AlbumsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AlbumsToolStripMenuItem.Click
+    Private Sub AlbumsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AlbumsToolStripMenuItem.Click, nouvel_album.Click
         ' Get Today's date.
         Dim Today As Date = Date.Today
         ' Assigning a Date to Text formats it with the current culture's short date pattern.

@@ -38,6 +38,12 @@ Public Class UserSession
         handler.Invoke(target, {If(e, EventArgs.Empty)})
     End Sub
 
+    ''' <summary>Enters, as a click does, the cell in column of the row whose keyColumn holds key.</summary>
+    Public Shared Sub Pick(grid As DataGridView, keyColumn As Integer, key As String, column As Integer)
+        grid.CurrentCell = Nothing
+        grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(keyColumn).Value) = key).Cells(column)
+    End Sub
+
     Private Sub closer_Tick(sender As Object, e As EventArgs) Handles closer.Tick
         For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
             Messages.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(box)))
@@ -52,15 +58,19 @@ Public Class UserSession
 End Class
 
 ''' <summary>
-''' A copy of the shipped empty database in a new folder, made the current directory and the
-''' DataDirectory, as the program's own folder is when it runs; the shipped file stays untouched.
+''' A copy of the shipped empty database and folders in a new folder, made the current directory
+''' and the DataDirectory, as the program's own folder is when it runs; the shipped files stay
+''' untouched.
 ''' </summary>
 Public Class TestCollection
     Public ReadOnly Folder As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
 
     Public Sub New()
-        IO.Directory.CreateDirectory(IO.Path.Combine(Folder, "Resources"))
-        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Resources", "Collection.mdb"), IO.Path.Combine(Folder, "Resources", "Collection.mdb"))
+        For Each file In {"Resources/Collection.mdb", "Photos/noimage.jpg"}
+            IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(IO.Path.Combine(Folder, file)))
+            IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, file), IO.Path.Combine(Folder, file))
+        Next
+        IO.Directory.CreateDirectory(IO.Path.Combine(Folder, "Scans"))
         Environment.CurrentDirectory = Folder
         AppDomain.CurrentDomain.SetData("DataDirectory", Folder)
     End Sub

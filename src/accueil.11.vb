@@ -356,8 +356,9 @@ Partial Public Class accueil
 
         Dim l_annee As String
 
-        ' The year is stored as text, so it can be concatenated into the LIKE pattern.
-        l_annee = Date.Now.Year
+        ' The year shown on the label (its first four characters), as text, so it can be
+        ' concatenated into the LIKE pattern.
+        l_annee = Mid(annee1_label.Text, 1, 4)
 
         Dim myDataAdapter As OleDbDataAdapter
 

@@ -6,13 +6,15 @@ Imports System.Reflection
 ''' <summary>
 ''' A user's session on a fresh copy of the collection: opens the main window the way the start
 ''' does, raises a control's event through its own On... method, and, while it lasts, closes each
-''' message box the job shows with Answer and records its text.
+''' message box the job shows with Answer and records its text, and cancels each other modal window,
+''' recording its title.
 ''' </summary>
 Public Class UserSession
     Implements IDisposable
 
     Public ReadOnly Collection As New TestCollection()
     Public ReadOnly Messages As New List(Of String)
+    Public ReadOnly Dialogs As New List(Of String)
     Public Answer As DialogResult = DialogResult.OK
     Private WithEvents closer As New Timer With {.Interval = 50}
     Private opened As accueil
@@ -45,9 +47,14 @@ Public Class UserSession
     End Sub
 
     Private Sub closer_Tick(sender As Object, e As EventArgs) Handles closer.Tick
-        For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
-            Messages.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(box)))
-            box.DialogResult = Answer
+        For Each shown In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
+            If shown.GetType().Name = "MessageBoxForm" Then
+                Messages.Add(CStr(shown.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(shown)))
+                shown.DialogResult = Answer
+            Else
+                Dialogs.Add(shown.Text)
+                shown.DialogResult = DialogResult.Cancel
+            End If
         Next
     End Sub
 

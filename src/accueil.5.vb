@@ -8,7 +8,7 @@ Partial Public Class accueil
     '##########################################################
     '##### Clique rafraichir - Refresh Event
     '##########################################################
-    Private Sub RafraichirLaffichageToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RafraichirLaffichageToolStripMenuItem.Click
+    Private Sub RafraichirLaffichageToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RafraichirLaffichageToolStripMenuItem.Click, actualise.Click, save.Click, EnregistrerLesModificationsToolStripMenuItem.Click
         'Actualisation des tableaux
         ALBUMSTableAdapter.Update(AlbumsDataSet)
         ' Update runs before Fill so edits made in the grids are written to the database before
@@ -68,7 +68,7 @@ Partial Public Class accueil
     '##########################################################
     '##### Mail -  Email Event
     '##########################################################
-    Private Sub MailToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MailToolStripMenuItem.Click
+    Private Sub MailToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MailToolStripMenuItem.Click, mail.Click
         ' Explorer hands the mailto URI to the default mail client.
         Shell("explorer ""mailto:contact@bulles-base.example?subject=A propos de GestiBulles""", AppWinStyle.MinimizedFocus)
     End Sub

@@ -26,4 +26,24 @@ Public Class ExplorerTests
             Assert.Equal("http://www.collection-base.example/base", Opened(w.LaBaseCommuneSurLeWebToolStripMenuItem))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub HelpForumAndMailOpenInExplorerFromTheMainAndAboutWindows()
+        Using session As New UserSession()
+            Dim w = session.Window
+            For Each item In {CObj(w.Web), w.help, w.AideToolStripMenuItem1}
+                Assert.Equal("http://www.gestibulles.example/aide.php", Opened(item))
+            Next
+            For Each item In {CObj(w.forum), w.ObtenezDuSupportSurLeForumToolStripMenuItem}
+                Assert.Equal("http://www.telnetec.example/forum/index.php&c=8", Opened(item))
+            Next
+            Assert.Equal("mailto:contact@bulles-base.example?subject=A propos de GestiBulles", Opened(w.mail))
+            UserSession.Raise(w.apropos, "Click")
+            Dim window = Application.OpenForms.OfType(Of about)().Single()
+            Assert.Equal("http://www.gestibulles.example/aide.php", Opened(window.web))
+            Assert.Equal("http://www.telnetec.example/forum/index.php&c=8", Opened(window.support))
+            Assert.Equal("mailto:contact@gestibulles.example?subject=A propos de GestiBulles", Opened(window.mail))
+            UserSession.Raise(window.exit_about, "Click")
+        End Using
+    End Sub
 End Class

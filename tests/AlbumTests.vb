@@ -96,6 +96,7 @@ Public Class AlbumTests
             w.selec_couv.FileName = cover
             UserSession.Raise(w.selec_couv, "FileOk", New CancelEventArgs())
             Assert.Equal(cover, w.adress_couv.Text)
+            Assert.NotNull(w.couv.Image)
             UserSession.Raise(w.enregistrer_couv, "Click")
             Assert.Equal("Image correctement associée!", session.Messages.Last())
             Assert.Equal(cover, session.Collection.Execute("SELECT Scan FROM ALBUMS"))

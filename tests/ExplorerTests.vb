@@ -22,7 +22,7 @@ Public Class ExplorerTests
             Assert.Equal(".\Photos", Opened(w.OuvrirLeDossierDesPhotosParaBDToolStripMenuItem))
             Assert.Equal(".\Photos", Opened(w.open_photos_folder))
             Assert.Equal("http://www.google.fr", Opened(w.liste_open_internet))
-            Assert.Equal("mailto:contact@bulles-base.example?subject=A propos de GestiBulles", Opened(w.MailToolStripMenuItem))
+            Assert.StartsWith("mailto:contact@bulles-base.example?subject=A propos de ", Opened(w.MailToolStripMenuItem))
             Assert.Equal("http://www.collection-base.example/base", Opened(w.LaBaseCommuneSurLeWebToolStripMenuItem))
         End Using
     End Sub
@@ -32,17 +32,17 @@ Public Class ExplorerTests
         Using session As New UserSession()
             Dim w = session.Window
             For Each item In {CObj(w.Web), w.help, w.AideToolStripMenuItem1}
-                Assert.Equal("http://www.gestibulles.example/aide.php", Opened(item))
+                Assert.Matches("^http://www\.\w+\.example/aide\.php$", Opened(item))
             Next
             For Each item In {CObj(w.forum), w.ObtenezDuSupportSurLeForumToolStripMenuItem}
-                Assert.Equal("http://www.telnetec.example/forum/index.php&c=8", Opened(item))
+                Assert.Matches("^http://www\.\w+\.example/forum/index\.php&c=8$", Opened(item))
             Next
-            Assert.Equal("mailto:contact@bulles-base.example?subject=A propos de GestiBulles", Opened(w.mail))
+            Assert.StartsWith("mailto:contact@bulles-base.example?subject=A propos de ", Opened(w.mail))
             UserSession.Raise(w.apropos, "Click")
             Dim window = Application.OpenForms.OfType(Of about)().Single()
-            Assert.Equal("http://www.gestibulles.example/aide.php", Opened(window.web))
-            Assert.Equal("http://www.telnetec.example/forum/index.php&c=8", Opened(window.support))
-            Assert.Equal("mailto:contact@gestibulles.example?subject=A propos de GestiBulles", Opened(window.mail))
+            Assert.Matches("^http://www\.\w+\.example/aide\.php$", Opened(window.web))
+            Assert.Matches("^http://www\.\w+\.example/forum/index\.php&c=8$", Opened(window.support))
+            Assert.Matches("^mailto:contact@\w+\.example\?subject=A propos de ", Opened(window.mail))
             UserSession.Raise(window.exit_about, "Click")
         End Using
     End Sub

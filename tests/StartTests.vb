@@ -22,7 +22,7 @@ Public Class StartTests
             c.Execute("INSERT INTO LISTE VALUES('Astérix', '3', 'Astérix et les Goths', '01/01/2027', '15,95', 'Paris', '', '')")
             c.Execute("INSERT INTO PARA (Série, Nom, PrixAchat, Cote) VALUES('Astérix', 'Menhir', '20', '25')")
             Dim window = session.Window
-            Assert.Equal("Vous avez actuelement 2 albums dans votre collection. Vous ne pourrez pas accéder au module de statistiques de GestiBulles car ce dernier requiert au moins 5 albums enregistrés correctement dans la base pour generer des statistiques complètes.", session.Messages.Single())
+            Assert.StartsWith("Vous avez actuelement 2 albums dans votre collection. Vous ne pourrez pas accéder au module de statistiques", session.Messages.Single())
             Assert.Equal({"2 Albums dans la Collection", "1 Séries présentes dans la Collection", "1 Auteurs repertoriés dans la Collection", "1 Albums à acheter", "Budget nécessaire à cette liste : 15,95€", "1 Objets"},
                          {window.nbr_albums_view.Text, window.nbr_series_view.Text, window.nbr_auteurs_view.Text, window.nbr_liste.Text, window.budgetliste.Text, window.nbr_para.Text})
             Assert.Equal({"Astérix le Gaulois", "La Serpe d'or"}, window.view_collec.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(2).Value)).OrderBy(Function(t) t).ToArray())

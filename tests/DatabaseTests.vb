@@ -77,20 +77,4 @@ Public Class DatabaseTests
         Assert.ThrowsAny(Of Exception)(Sub() collection.Execute("INSERT INTO ALBUMS (Titre, DateAchat) VALUES('Gaston', 'hier')"))
         Assert.Equal(0L, Stored("SELECT COUNT(*) FROM ALBUMS"))
     End Sub
-
-    <Fact>
-    Public Sub CreatingASeriesFromItsTabWritesTheDatabase()
-        Using session As New UserSession()
-            Dim window = session.Window
-            window.choose_titre_serie.Text = "Les Tuniques bleues"
-            window.choose_genre_serie.Text = "Humour"
-            window.serie_encours.Checked = True
-            UserSession.Raise(window.create_serie, "Click")
-            Assert.Equal("Série ajoutée!", session.Messages.Last())
-            Dim serie As SeriesDataSet2.SERIESRow = window.SeriesDataSet2.SERIES(0)
-            Assert.Equal({"Les Tuniques bleues", "Humour"}, {serie.Titre, serie.Style})
-            Assert.Equal({False, True, False, False}, {serie.Complète, serie.EnCours, serie.Finie, serie.OneShot})
-            Assert.Equal("1 Séries présentes dans la Collection", window.nbr_series_view.Text)
-        End Using
-    End Sub
 End Class

@@ -9,10 +9,6 @@ Public Class AlbumTests
         w.choose_editor.Text = "Casterman" : w.choose_style.Text = "Aventure" : w.choose_lieu.Text = "Bruxelles"
     End Sub
 
-    Private Shared Function Titles(w As accueil) As String()
-        Return w.view_collec.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(2).Value)).OrderBy(Function(t) t).ToArray()
-    End Function
-
     <Fact>
     Public Sub AlbumsAreCreatedSelectedModifiedAndDeleted()
         Using session As New UserSession()
@@ -22,7 +18,7 @@ Public Class AlbumTests
             FillAlbum(w, "Tintin", "10", "L'Île noire", "Hergé", "Hergé", "9,95", "02/01/2025")
             UserSession.Raise(w.create_album, "Click")
             Assert.Equal("Album ajouté à la Collection avec succès!", session.Messages.Last())
-            Assert.Equal({"L'Étoile mystérieuse", "L'Île noire"}, Titles(w))
+            Assert.Equal({"L'Étoile mystérieuse", "L'Île noire"}, UserSession.Keys(w.view_collec, 2))
             Assert.Equal("2 Albums dans la Collection", w.nbr_albums_view.Text)
             Assert.Equal("", w.choose_titre.Text)
             Assert.Equal(1L, session.Collection.Execute("SELECT COUNT(*) FROM SERIES WHERE Titre = 'Tintin'"))
@@ -42,7 +38,7 @@ Public Class AlbumTests
             w.choose_scenarist.Text = "Georges Remi"
             UserSession.Raise(w.modif_album, "Click")
             Assert.Equal("Album modifié avec succès!", session.Messages.Last())
-            Assert.Equal({"L'Étoile mystérieuse", "L'Île Noire (1943)"}, Titles(w))
+            Assert.Equal({"L'Étoile mystérieuse", "L'Île Noire (1943)"}, UserSession.Keys(w.view_collec, 2))
             Assert.Equal(11.2, CDbl(session.Collection.Execute("SELECT PrixAchat FROM ALBUMS WHERE Titre = 'L''Île Noire (1943)'")), 2)
             Assert.Equal(1L, session.Collection.Execute("SELECT COUNT(*) FROM AUTEURS WHERE NOMouPseudo = 'Georges Remi'"))
 
@@ -51,7 +47,7 @@ Public Class AlbumTests
             UserSession.Pick(w.view_collec, 2, "L'Étoile mystérieuse", 2)
             UserSession.Raise(w.SupprimerUnAlbumDeLaCollectionToolStripMenuItem, "Click")
             Assert.Equal("Album supprimé de la Collection avec succès!", session.Messages.Last())
-            Assert.Empty(Titles(w))
+            Assert.Empty(UserSession.Keys(w.view_collec, 2))
             Assert.Equal("0 Albums dans la Collection", w.nbr_albums_view.Text)
         End Using
     End Sub

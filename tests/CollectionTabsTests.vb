@@ -2,10 +2,6 @@ Imports System.ComponentModel
 
 Public Class CollectionTabsTests
 
-    Private Shared Function Keys(grid As DataGridView, column As Integer) As String()
-        Return grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(column).Value)).OrderBy(Function(k) k).ToArray()
-    End Function
-
     Private Shared Sub CreateSerie(w As accueil, titre As String, genre As String, complete As Boolean, enCours As Boolean)
         w.choose_titre_serie.Text = titre : w.choose_genre_serie.Text = genre
         w.serie_complete.Checked = complete : w.serie_encours.Checked = enCours
@@ -21,7 +17,7 @@ Public Class CollectionTabsTests
             Assert.Equal("Vous devez choisir un titre pour cette nouvelle série!", session.Messages.Last())
             CreateSerie(w, "Astérix", "Humour", True, False)
             CreateSerie(w, "Les Tuniques bleues", "Western", False, True)
-            Assert.Equal({"Astérix", "Les Tuniques bleues"}, Keys(w.view_series, 0))
+            Assert.Equal({"Astérix", "Les Tuniques bleues"}, UserSession.Keys(w.view_series, 0))
             Assert.Equal("2 Séries présentes dans la Collection", w.nbr_series_view.Text)
 
             UserSession.Pick(w.view_series, 0, "Astérix", 0)
@@ -40,7 +36,7 @@ Public Class CollectionTabsTests
             UserSession.Pick(w.view_series, 0, "Les Tuniques bleues", 0)
             UserSession.Raise(w.supp_serie, "Click")
             Assert.Equal("Série supprimée!", session.Messages.Last())
-            Assert.Equal({"Astérix le Gaulois"}, Keys(w.view_series, 0))
+            Assert.Equal({"Astérix le Gaulois"}, UserSession.Keys(w.view_series, 0))
             Assert.Equal("1 Séries présentes dans la Collection", w.nbr_series_view.Text)
 
             UserSession.Pick(w.view_series, 0, "Astérix le Gaulois", 0)
@@ -59,7 +55,7 @@ Public Class CollectionTabsTests
                 UserSession.Raise(w.create_auteur, "Click")
             Next
             Assert.Equal("Vous devez entrer un nom!", session.Messages.Last())
-            Assert.Equal({"Franquin", "Hergé"}, Keys(w.view_auteurs, 0))
+            Assert.Equal({"Franquin", "Hergé"}, UserSession.Keys(w.view_auteurs, 0))
             Assert.Equal("2 Auteurs repertoriés dans la Collection", w.nbr_auteurs_view.Text)
 
             UserSession.Pick(w.view_auteurs, 0, "Hergé", 0)
@@ -76,7 +72,7 @@ Public Class CollectionTabsTests
             UserSession.Pick(w.view_auteurs, 0, "Franquin", 0)
             UserSession.Raise(w.supp_auteur, "Click")
             Assert.Equal("Auteur supprimé avec succés!", session.Messages.Last())
-            Assert.Equal({"Hergé"}, Keys(w.view_auteurs, 0))
+            Assert.Equal({"Hergé"}, UserSession.Keys(w.view_auteurs, 0))
 
             UserSession.Pick(w.view_auteurs, 0, "Hergé", 0)
             UserSession.Raise(w.nouv_auteur, "Click")
@@ -115,7 +111,7 @@ Public Class CollectionTabsTests
             Next
             Assert.StartsWith("Vous devez entrer un prix pour cet album à acheter!", session.Messages(session.Messages.Count - 2))
             Assert.Equal("Vous devez entrer un titre pour cet album!", session.Messages.Last())
-            Assert.Equal({"La Marque jaune", "Le Piège diabolique"}, Keys(w.view_liste, 2))
+            Assert.Equal({"La Marque jaune", "Le Piège diabolique"}, UserSession.Keys(w.view_liste, 2))
             Assert.Equal({"2 Albums à acheter", "Budget nécessaire à cette liste : 28,45€"}, {w.nbr_liste.Text, w.budgetliste.Text})
 
             UserSession.Pick(w.view_liste, 2, "La Marque jaune", 2)
@@ -128,7 +124,7 @@ Public Class CollectionTabsTests
             w.liste_choose_prix.Text = "14"
             UserSession.Raise(w.liste_modif, "Click")
             Assert.Equal("Album modifié avec succès!", session.Messages.Last())
-            Assert.Equal({"La Marque jaune (EO)", "Le Piège diabolique"}, Keys(w.view_liste, 2))
+            Assert.Equal({"La Marque jaune (EO)", "Le Piège diabolique"}, UserSession.Keys(w.view_liste, 2))
             Assert.Equal("Budget nécessaire à cette liste : 26,5€", w.budgetliste.Text)
 
             UserSession.Pick(w.view_liste, 2, "Le Piège diabolique", 2)
@@ -153,7 +149,7 @@ Public Class CollectionTabsTests
                 UserSession.Raise(w.para_creer, "Click")
             Next
             Assert.Equal("Objet créé avec succès!", session.Messages.Last())
-            Assert.Equal({"Buste du capitaine Haddock", "Fusée lunaire"}, Keys(w.view_para, 1))
+            Assert.Equal({"Buste du capitaine Haddock", "Fusée lunaire"}, UserSession.Keys(w.view_para, 1))
             Assert.Equal("2 Objets", w.nbr_para.Text)
             w.para_choose_nom.Text = "Tintin en kilt" : w.para_choose_fabricant.Text = ""
             UserSession.Raise(w.para_creer, "Click")
@@ -187,7 +183,7 @@ Public Class CollectionTabsTests
             UserSession.Pick(w.view_para, 1, "Buste du capitaine Haddock", 1)
             UserSession.Raise(w.para_suppr, "Click")
             Assert.Equal("Objet supprimé!", session.Messages.Last())
-            Assert.Equal({"Fusée lunaire"}, Keys(w.view_para, 1))
+            Assert.Equal({"Fusée lunaire"}, UserSession.Keys(w.view_para, 1))
             Assert.Equal("1 Objets", w.nbr_para.Text)
 
             w.para_choose_nom.Text = "Tintin en kilt"

@@ -25,7 +25,7 @@ Public Class StartTests
             Assert.StartsWith("Vous avez actuelement 2 albums dans votre collection. Vous ne pourrez pas accéder au module de statistiques", session.Messages.Single())
             Assert.Equal({"2 Albums dans la Collection", "1 Séries présentes dans la Collection", "1 Auteurs repertoriés dans la Collection", "1 Albums à acheter", "Budget nécessaire à cette liste : 15,95€", "1 Objets"},
                          {window.nbr_albums_view.Text, window.nbr_series_view.Text, window.nbr_auteurs_view.Text, window.nbr_liste.Text, window.budgetliste.Text, window.nbr_para.Text})
-            Assert.Equal({"Astérix le Gaulois", "La Serpe d'or"}, window.view_collec.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(2).Value)).OrderBy(Function(t) t).ToArray())
+            Assert.Equal({"Astérix le Gaulois", "La Serpe d'or"}, UserSession.Keys(window.view_collec, 2))
             Assert.Equal("Goscinny", window.choose_scenarist.Items.Cast(Of DataRowView)().Single()("NOMouPseudo"))
             Assert.Equal("Version Démo", window.version_demo_or_complete.Text)
             Assert.Contains("Tintin", window.series_listbox.Items.Cast(Of String)())

@@ -46,6 +46,11 @@ Public Class UserSession
         grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(keyColumn).Value) = key).Cells(column)
     End Sub
 
+    ''' <summary>The values of a grid's column, sorted.</summary>
+    Public Shared Function Keys(grid As DataGridView, column As Integer) As String()
+        Return grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(column).Value)).OrderBy(Function(k) k).ToArray()
+    End Function
+
     Private Sub closer_Tick(sender As Object, e As EventArgs) Handles closer.Tick
         For Each shown In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
             If shown.GetType().Name = "MessageBoxForm" Then

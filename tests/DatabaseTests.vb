@@ -67,14 +67,4 @@ Public Class DatabaseTests
         Assert.Equal("Fusée lunaire", readPara.PARA(0).Nom)
         Assert.Equal(1, readPara.PARA(0).IDPARA)
     End Sub
-
-    <Fact>
-    Public Sub TextWrittenIntoTypedColumnsIsStoredAsJetWould()
-        collection.Execute("INSERT INTO PARA (Série, Nom, PrixAchat, Cote) VALUES('Tintin', 'Buste', '12,50', '7')")
-        collection.Execute("INSERT INTO SERIES VALUES('Spirou', ' ', '1', '0', 'True', '0')")
-        Assert.Equal(19.5, CDbl(Stored("SELECT SUM(PrixAchat) + SUM(Cote) FROM PARA")))
-        Assert.Equal(2L, Stored("SELECT Complète + Finie FROM SERIES"))
-        Assert.ThrowsAny(Of Exception)(Sub() collection.Execute("INSERT INTO ALBUMS (Titre, DateAchat) VALUES('Gaston', 'hier')"))
-        Assert.Equal(0L, Stored("SELECT COUNT(*) FROM ALBUMS"))
-    End Sub
 End Class

@@ -14,9 +14,9 @@ Partial Public Class accueil
         ' FileMode.Create truncates an existing file of the same name rather than appending to it.
         Dim fs As FileStream = New FileStream(filename, FileMode.Create, FileAccess.Write)
         ' A StreamWriter built on a stream without an explicit encoding writes UTF-8. The page
-        ' declares no charset.
+        ' declares that charset in a meta tag.
         Dim sw As StreamWriter = New StreamWriter(fs)
-        sw.WriteLine("<html><head><title>Mes albums</title></head><body>")
+        sw.WriteLine("<html><head><meta http-equiv=""Content-Type"" content=""text/html; charset=utf-8""><title>Mes albums</title></head><body>")
         ' This header row has 19 cells. Each loop pass must write exactly 19 cells, or the columns
         ' shift.
         sw.WriteLine("<center><table border=""1""><tr><td>Serie</td><td>N</td><td>Titre</td><td>Scenariste</td><td>Dessinateur</td><td>DL</td><td>Edition</td><td>Prix Achat</td><td>Date Achat</td><td>Lieu Achat</td><td>Editeur</td><td>Collection</td><td>Planches</td><td>Cote</td><td>Style</td><td>Commentaires</td><td>Perso1</td><td>Perso2</td><td>Perso3</td></tr> ")
@@ -24,8 +24,9 @@ Partial Public Class accueil
         Dim cheminutil As String
         Dim reader As OleDbDataReader
         Dim strm_requete As String
-        Dim cn_requeteExp As OleDbConnection
+        Dim cn_requeteExp As OleDbConnection = Nothing
         Dim cmd As OleDbCommand
+        Try
 
         ' The Data Source below is relative, so the current directory is set to the executable's
         ' folder first. Without this, .\Resources\Collection.mdb would resolve against whatever
@@ -53,7 +54,7 @@ Partial Public Class accueil
             Dim c, ctemp As String
 
             ' GetValue returns Object and is converted to String implicitly. A DBNull field fails
-            ' that conversion and throws, leaving the output file open and partly written.
+            ' that conversion and throws, leaving the output file partly written.
             titretemp = reader.GetValue(0)
             ' VB Replace compares case-sensitively by default, so only the lowercase accented
             ' letters listed are candidates. Uppercase forms such as É pass through unchanged.
@@ -61,14 +62,14 @@ Partial Public Class accueil
             c = Replace(c, "é", "e")
             c = Replace(c, "à", "a")
             c = Replace(c, "ê", "e")
-            ctemp = Replace(c, "ë", "e")
+            c = Replace(c, "ë", "e")
             c = Replace(c, "ï", "i")
-            ctemp = Replace(c, "î", "i")
+            c = Replace(c, "î", "i")
             ctemp = Replace(c, "ç", "c")
             c = Replace(ctemp, "ô", "o")
             titre = Replace(c, "ù", "u")
 
-            sw.WriteLine("<tr><td>" & titre & "</td>")
+            sw.WriteLine("<tr><td>" & EncodeHtml(titre) & "</td>")
 
             Dim tome As String
             ' Numeric and date fields are converted with the current culture, so decimal
@@ -83,12 +84,13 @@ Partial Public Class accueil
             t = Replace(t, "é", "e")
             t = Replace(t, "à", "a")
             t = Replace(t, "ê", "e")
-            ttemp = Replace(t, "ë", "e")
+            t = Replace(t, "ë", "e")
             t = Replace(t, "ï", "i")
-            ttemp = Replace(t, "î", "i")
+            t = Replace(t, "î", "i")
             ttemp = Replace(t, "ç", "c")
             art = Replace(ttemp, "ô", "o")
-            sw.WriteLine("<td>" & art & "</td>")
+            art = Replace(art, "ù", "u")
+            sw.WriteLine("<td>" & EncodeHtml(art) & "</td>")
 
             Dim scenar, scenartemp As String
             scenar = reader.GetValue(3)
@@ -96,13 +98,13 @@ Partial Public Class accueil
             scenar = Replace(scenar, "é", "e")
             scenar = Replace(scenar, "à", "a")
             scenar = Replace(scenar, "ê", "e")
-            scenartemp = Replace(scenar, "ë", "e")
+            scenar = Replace(scenar, "ë", "e")
             scenar = Replace(scenar, "ï", "i")
-            scenartemp = Replace(scenar, "î", "i")
+            scenar = Replace(scenar, "î", "i")
             scenar = Replace(scenar, "ç", "c")
             scenar = Replace(scenar, "ô", "o")
             scenar = Replace(scenar, "ù", "u")
-            sw.WriteLine("<td>" & scenar & "</td>")
+            sw.WriteLine("<td>" & EncodeHtml(scenar) & "</td>")
 
             Dim dessin, dessintemp As String
             Dim x, xtemp As String
@@ -111,20 +113,20 @@ Partial Public Class accueil
             x = Replace(x, "é", "e")
             x = Replace(x, "à", "a")
             x = Replace(x, "ê", "e")
-            xtemp = Replace(x, "ë", "e")
+            x = Replace(x, "ë", "e")
             x = Replace(x, "ï", "i")
-            xtemp = Replace(x, "î", "i")
+            x = Replace(x, "î", "i")
             xtemp = Replace(x, "ç", "c")
             x = Replace(xtemp, "ô", "o")
             dessin = Replace(x, "ù", "u")
-            sw.WriteLine("<td>" & dessin & "</td>")
+            sw.WriteLine("<td>" & EncodeHtml(dessin) & "</td>")
 
             Dim DL As String
             DL = reader.GetValue(5)
             sw.WriteLine("<td>" & DL & "</td>")
 
             Dim edit As String : edit = reader.GetValue(6)
-            sw.WriteLine("<td>" & edit & "</td>")
+            sw.WriteLine("<td>" & EncodeHtml(edit) & "</td>")
 
             Dim PA As String : PA = reader.GetValue(7)
             sw.WriteLine("<td>" & PA & "</td>")
@@ -138,13 +140,13 @@ Partial Public Class accueil
             Lieuz = Replace(Lieuz, "é", "e")
             Lieut = Replace(Lieuz, "à", "a")
             Lieuz = Replace(Lieut, "ê", "e")
-            Lieut = Replace(Lieuz, "ë", "e")
+            Lieuz = Replace(Lieuz, "ë", "e")
             Lieut = Replace(Lieuz, "ï", "i")
-            Lieuz = Replace(Lieut, "î", "i")
+            Lieut = Replace(Lieut, "î", "i")
             Lieuz = Replace(Lieut, "ç", "c")
             Lieut = Replace(Lieuz, "ô", "o")
             Lieuz = Replace(Lieut, "ù", "u")
-            sw.WriteLine("<td>" & Lieuz & "</td>")
+            sw.WriteLine("<td>" & EncodeHtml(Lieuz) & "</td>")
 
             Dim edit_album As String : edit_album = reader.GetValue(10)
             Dim p_ar As String
@@ -155,13 +157,13 @@ Partial Public Class accueil
             p = Replace(p_ar, "à", "a")
             p_ar = Replace(p, "ê", "e")
             p = Replace(p_ar, "ë", "e")
-            p = Replace(p_ar, "ï", "i")
+            p = Replace(p, "ï", "i")
             p_ar = Replace(p, "î", "i")
-            p_ar = Replace(p, "ç", "c")
+            p_ar = Replace(p_ar, "ç", "c")
             p = Replace(p_ar, "ô", "o")
             p_ar = Replace(p, "ù", "u")
 
-            sw.WriteLine("<td>" & p_ar & "</td>")
+            sw.WriteLine("<td>" & EncodeHtml(p_ar) & "</td>")
 
             Dim v As String : v = reader.GetValue(11)
             Dim v_ar As String
@@ -172,12 +174,12 @@ Partial Public Class accueil
 
             v_ar = Replace(v_ar, "ê", "e")
             vtemp = Replace(v_ar, "ë", "e")
-            vtemp = Replace(v_ar, "ï", "i")
+            vtemp = Replace(vtemp, "ï", "i")
             v_ar = Replace(vtemp, "î", "i")
-            v_ar = Replace(vtemp, "ç", "c")
+            v_ar = Replace(v_ar, "ç", "c")
             vtemp = Replace(v_ar, "ô", "o")
             u = Replace(vtemp, "ù", "u")
-            sw.WriteLine("<td>" & u & "</td>")
+            sw.WriteLine("<td>" & EncodeHtml(u) & "</td>")
 
             Dim p1 As String = reader.GetValue(12)
             sw.WriteLine("<td>" & p1 & "</td>")
@@ -192,74 +194,74 @@ Partial Public Class accueil
             style_ar = Replace(styletemp, "à", "a")
 
             style_ar = Replace(style_ar, "ê", "e")
-            styletemp = Replace(style_ar, "ë", "e")
+            style_ar = Replace(style_ar, "ë", "e")
             styletemp = Replace(style_ar, "ï", "i")
-            style_ar = Replace(styletemp, "î", "i")
+            styletemp = Replace(styletemp, "î", "i")
             style_ar = Replace(styletemp, "ç", "c")
             styletemp = Replace(style_ar, "ô", "o")
             style = Replace(styletemp, "ù", "u")
 
-            sw.WriteLine("<td>" & style & "</td>")
+            sw.WriteLine("<td>" & EncodeHtml(style) & "</td>")
 
             Dim comms, comms_ar, comms_temp As String
-            comms = reader.GetValue(15)
+            comms = Convert.ToString(reader.GetValue(15))
             comms_temp = Replace(comms, "è", "e")
             comms_temp = Replace(comms_temp, "é", "e")
             comms_ar = Replace(comms_temp, "à", "a")
 
             comms_ar = Replace(comms_ar, "ê", "e")
-            comms_temp = Replace(comms_ar, "ë", "e")
+            comms_ar = Replace(comms_ar, "ë", "e")
             comms_temp = Replace(comms_ar, "ï", "i")
-            comms_ar = Replace(comms_temp, "î", "i")
+            comms_temp = Replace(comms_temp, "î", "i")
             comms_ar = Replace(comms_temp, "ç", "c")
             comms_temp = Replace(comms_ar, "ô", "o")
             comms = Replace(comms_temp, "ù", "u")
 
-            sw.WriteLine("<td>" & comms & "</td>")
+            sw.WriteLine("<td>" & EncodeHtml(comms) & "</td>")
 
             Dim p2, p2b, p2c, p2d As String
-            p2 = reader.GetValue(16)
+            p2 = Convert.ToString(reader.GetValue(16))
             p2d = Replace(p2, "è", "e")
             p2d = Replace(p2d, "é", "e")
             p2c = Replace(p2d, "à", "a")
             p2d = Replace(p2c, "ê", "e")
             p2c = Replace(p2d, "ë", "e")
-            p2c = Replace(p2d, "ï", "i")
+            p2c = Replace(p2c, "ï", "i")
             p2d = Replace(p2c, "î", "i")
-            p2d = Replace(p2c, "ç", "c")
+            p2d = Replace(p2d, "ç", "c")
             p2c = Replace(p2d, "ô", "o")
             p2b = Replace(p2c, "ù", "u")
-            sw.WriteLine("<td>" & p2b & "</td>")
+            sw.WriteLine("<td>" & EncodeHtml(p2b) & "</td>")
 
             Dim pa1, pa1b, pa1c, pa1d As String
-            pa1 = reader.GetValue(17)
+            pa1 = Convert.ToString(reader.GetValue(17))
             pa1d = Replace(pa1, "è", "e")
             pa1d = Replace(pa1d, "é", "e")
             pa1c = Replace(pa1d, "à", "a")
             pa1d = Replace(pa1c, "ê", "e")
             pa1c = Replace(pa1d, "ë", "e")
-            pa1c = Replace(pa1d, "ï", "i")
+            pa1c = Replace(pa1c, "ï", "i")
             pa1d = Replace(pa1c, "î", "i")
-            pa1d = Replace(pa1c, "ç", "c")
+            pa1d = Replace(pa1d, "ç", "c")
             pa1c = Replace(pa1d, "ô", "o")
             pa1b = Replace(pa1c, "ù", "u")
 
-            sw.WriteLine("<td>" & pa1b & "</td>")
+            sw.WriteLine("<td>" & EncodeHtml(pa1b) & "</td>")
 
             Dim pa2, pa2b, pa2c, pa2d As String
-            pa2 = reader.GetValue(18)
+            pa2 = Convert.ToString(reader.GetValue(18))
             pa2d = Replace(pa2, "è", "e")
             pa2d = Replace(pa2d, "é", "e")
             pa2c = Replace(pa2d, "à", "a")
             pa2d = Replace(pa2c, "ê", "e")
             pa2c = Replace(pa2d, "ë", "e")
-            pa2c = Replace(pa2d, "ï", "i")
+            pa2c = Replace(pa2c, "ï", "i")
             pa2d = Replace(pa2c, "î", "i")
-            pa2d = Replace(pa2c, "ç", "c")
+            pa2d = Replace(pa2d, "ç", "c")
             pa2c = Replace(pa2d, "ô", "o")
             pa2b = Replace(pa2c, "ù", "u")
             ' This is the 19th cell, so the row is closed here.
-            sw.WriteLine("<td>" & pa2b & "</td></tr>")
+            sw.WriteLine("<td>" & EncodeHtml(pa2b) & "</td></tr>")
         End While
         sw.WriteLine("</table><br><br>")
         ' Closing the connection also ends the open reader. Nothing reads from it after the loop.
@@ -278,8 +280,16 @@ Partial Public Class accueil
         ' This runs inside the FileOk handler, so the message appears before the save dialog has
         ' closed.
         MsgBox("Exportation effectuée avec succès!")
+        Finally
+            sw.Close()
+            If cn_requeteExp IsNot Nothing Then cn_requeteExp.Close()
+        End Try
 
     End Sub
+
+    Private Shared Function EncodeHtml(ByVal s As String) As String
+        Return Replace(Replace(Replace(Replace(s, "&", "&amp;"), "<", "&lt;"), ">", "&gt;"), """", "&quot;")
+    End Function
 
     Private Sub EnDocumentEXCELToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnDocumentEXCELToolStripMenuItem.Click
         ' The dialog's return value is not checked here. Any work happens in handlers attached to

@@ -18,6 +18,8 @@ Partial Public Class accueil
         ' This StreamWriter writes UTF-8 without a byte-order mark. Stripping the accents keeps
         ' the common French letters readable by tools that assume another code page.
         Dim aStreamWriter As New StreamWriter(fichier_export_csv)
+        Dim monConnexion As OleDbConnection = Nothing
+        Try
 
         ' The first line is a title, so a CSV reader finds the column names on the second line.
         aStreamWriter.WriteLine("Mes albums")
@@ -36,7 +38,7 @@ Partial Public Class accueil
         ' The Jet 4.0 provider exists only as 32-bit, so the process must run as x86.
         chemin_acces = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source = .\Resources\Collection.mdb"
 
-        Dim monConnexion As New OleDbConnection(chemin_acces)
+        monConnexion = New OleDbConnection(chemin_acces)
         invoiceCmd = New OleDbCommand
 
         monConnexion.Open()
@@ -76,7 +78,7 @@ Partial Public Class accueil
             Dim numero As String = fournitures_reparation.GetValue(1)
 
             Dim titre As String = fournitures_reparation.GetValue(2)
-            ' The title chain has no ù step, so ù stays in titles in both exports.
+            ' The title chain strips ù as well, in both exports.
             Dim titre_1 As String = Replace(titre, "è", "e")
             Dim titre_2 As String = Replace(titre_1, "é", "e")
             Dim titre_3 As String = Replace(titre_2, "à", "a")
@@ -86,6 +88,7 @@ Partial Public Class accueil
             Dim titre_7 As String = Replace(titre_6, "î", "i")
             Dim titre_8 As String = Replace(titre_7, "ç", "c")
             Dim titre_9 As String = Replace(titre_8, "ô", "o")
+            Dim titre_10 As String = Replace(titre_9, "ù", "u")
 
             Dim scenariste As String = fournitures_reparation.GetValue(3)
             Dim scenariste_1 As String = Replace(scenariste, "è", "e")
@@ -170,7 +173,7 @@ Partial Public Class accueil
             Dim style_9 As String = Replace(style_8, "ô", "o")
             Dim style_10 As String = Replace(style_9, "ù", "u")
 
-            Dim commentaires As String = fournitures_reparation.GetValue(15)
+            Dim commentaires As String = fournitures_reparation.GetValue(15).ToString()
             Dim commentaires_1 As String = Replace(commentaires, "è", "e")
             Dim commentaires_2 As String = Replace(commentaires_1, "é", "e")
             Dim commentaires_3 As String = Replace(commentaires_2, "à", "a")
@@ -182,7 +185,7 @@ Partial Public Class accueil
             Dim commentaires_9 As String = Replace(commentaires_8, "ô", "o")
             Dim commentaires_10 As String = Replace(commentaires_9, "ù", "u")
 
-            Dim perso1 As String = fournitures_reparation.GetValue(16)
+            Dim perso1 As String = fournitures_reparation.GetValue(16).ToString()
             Dim perso1_1 As String = Replace(perso1, "è", "e")
             Dim perso1_2 As String = Replace(perso1_1, "é", "e")
             Dim perso1_3 As String = Replace(perso1_2, "à", "a")
@@ -194,7 +197,7 @@ Partial Public Class accueil
             Dim perso1_9 As String = Replace(perso1_8, "ô", "o")
             Dim perso1_10 As String = Replace(perso1_9, "ù", "u")
 
-            Dim perso2 As String = fournitures_reparation.GetValue(17)
+            Dim perso2 As String = fournitures_reparation.GetValue(17).ToString()
             Dim perso2_1 As String = Replace(perso2, "è", "e")
             Dim perso2_2 As String = Replace(perso2_1, "é", "e")
             Dim perso2_3 As String = Replace(perso2_2, "à", "a")
@@ -206,7 +209,7 @@ Partial Public Class accueil
             Dim perso2_9 As String = Replace(perso2_8, "ô", "o")
             Dim perso2_10 As String = Replace(perso2_9, "ù", "u")
 
-            Dim perso3 As String = fournitures_reparation.GetValue(18)
+            Dim perso3 As String = fournitures_reparation.GetValue(18).ToString()
             Dim perso3_1 As String = Replace(perso3, "è", "e")
             Dim perso3_2 As String = Replace(perso3_1, "é", "e")
             Dim perso3_3 As String = Replace(perso3_2, "à", "a")
@@ -219,7 +222,7 @@ Partial Public Class accueil
             Dim perso3_10 As String = Replace(perso3_9, "ù", "u")
 
             'On écrit dans le flux
-            aStreamWriter.WriteLine("" & serie_10 & ";" & numero & ";" & titre_9 & ";" & scenariste_10 & ";" & dessinateur_10 & ";" & dl & ";" & edition & ";" & prix_achat & ";" & date_achat & ";" & lieu_achat_10 & ";" & editeur_10 & ";" & collection_album_10 & ";" & planches & ";" & cote & ";" & style_10 & ";" & commentaires_10 & ";" & perso1_10 & ";" & perso2_10 & ";" & perso3_10 & "")
+            aStreamWriter.WriteLine("" & serie_10 & ";" & numero & ";" & titre_10 & ";" & scenariste_10 & ";" & dessinateur_10 & ";" & dl & ";" & edition & ";" & prix_achat & ";" & date_achat & ";" & lieu_achat_10 & ";" & editeur_10 & ";" & collection_album_10 & ";" & planches & ";" & cote & ";" & style_10 & ";" & commentaires_10 & ";" & perso1_10 & ";" & perso2_10 & ";" & perso3_10 & "")
 
         End While
 
@@ -239,6 +242,10 @@ Partial Public Class accueil
         aStreamWriter.Flush()
         aStreamWriter.Close()
         fichier_export_csv.Close()
+        Finally
+            If monConnexion IsNot Nothing Then monConnexion.Close()
+            aStreamWriter.Close()
+        End Try
 
         ' This message is reached only if every row was read and written without an exception.
         MsgBox("Exportation effectuée avec succès!")
@@ -268,6 +275,8 @@ Partial Public Class accueil
         fichier_export_txt = New FileStream((chemin_export_txt), FileMode.Create, FileAccess.Write)
         ' This writes UTF-8 without a byte-order mark, as in the CSV export.
         Dim aStreamWriter As New StreamWriter(fichier_export_txt)
+        Dim monConnexion As OleDbConnection = Nothing
+        Try
 
         aStreamWriter.WriteLine("Mes albums")
         aStreamWriter.WriteLine("----------")
@@ -282,7 +291,7 @@ Partial Public Class accueil
         System.IO.Directory.SetCurrentDirectory(Application.StartupPath)
         chemin_acces = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source = .\Resources\Collection.mdb"
 
-        Dim monConnexion As New OleDbConnection(chemin_acces)
+        monConnexion = New OleDbConnection(chemin_acces)
         invoiceCmd = New OleDbCommand
 
         monConnexion.Open()
@@ -326,9 +335,10 @@ Partial Public Class accueil
             Dim titre_7 As String = Replace(titre_6, "î", "i")
             Dim titre_8 As String = Replace(titre_7, "ç", "c")
             Dim titre_9 As String = Replace(titre_8, "ô", "o")
+            Dim titre_10 As String = Replace(titre_9, "ù", "u")
 
             'On écrit dans le flux
-            aStreamWriter.WriteLine("" & serie_10 & " - " & numero & " - " & titre_9 & "")
+            aStreamWriter.WriteLine("" & serie_10 & " - " & numero & " - " & titre_10 & "")
 
         End While
 
@@ -346,6 +356,10 @@ Partial Public Class accueil
         aStreamWriter.Flush()
         aStreamWriter.Close()
         fichier_export_txt.Close()
+        Finally
+            If monConnexion IsNot Nothing Then monConnexion.Close()
+            aStreamWriter.Close()
+        End Try
 
         MsgBox("Exportation effectuée avec succès!")
     End Sub

@@ -20,6 +20,7 @@ Partial Public Class accueil
         Dim NewCmd As OleDbCommand = New OleDbCommand
 
         NewConn.Open()
+        Try
         NewCmd.Connection = NewConn
 
         'calcul nombre total d'albums'
@@ -524,10 +525,10 @@ Partial Public Class accueil
                 nbscenaristes = commscenariste.ExecuteScalar()
                 nbdessinateurs = commdessinateur.ExecuteScalar()
                 scendess = commscendess.ExecuteScalar()
-                averagepage = commaveragepage.ExecuteScalar()
-                sumpage = commsumpage.ExecuteScalar()
-                sumcote = commsumcote.ExecuteScalar()
-                sumprix = commsumprix.ExecuteScalar()
+                averagepage = ScalarOrZero(commaveragepage)
+                sumpage = ScalarOrZero(commsumpage)
+                sumcote = ScalarOrZero(commsumcote)
+                sumprix = ScalarOrZero(commsumprix)
                 caster = commeditcasterman.ExecuteScalar()
                 dupu = commeditdupuis.ExecuteScalar()
                 darg = commeditdargaud.ExecuteScalar()
@@ -724,15 +725,15 @@ Partial Public Class accueil
                 'Calcul du nombre de series par auteur'
                 nbserieparauteur = nbserie / nbauteur
                 'Calcul nombre de planches moyen par serie'
-                nbpage = sumpage / nbserie
+                nbpage = If(nbserie = 0, 0, sumpage / nbserie)
                 'Calcul de la valeur moyenne d'un album a l'achat'
                 getachatparalbum = sumprix / nbalbumtotal
                 'Calcul de la valeur moyenne d'un album a la cote'
                 coteparalbumm = sumcote / nbalbumtotal
                 'Calcul de la valeur moyenne d'une serie a l'achat'
-                getachatparserie = (sumprix / nbserie)
+                getachatparserie = If(nbserie = 0, 0, (sumprix / nbserie))
                 'Calcul de la valeur moyenne d'une serie a la cote'
-                coteparseriee = (sumcote / nbserie)
+                coteparseriee = If(nbserie = 0, 0, (sumcote / nbserie))
 
                 'Feed des strings'
                 achatparalbum.Text = "Valeur moyenne d'un album à l'achat : " & getachatparalbum & "€"
@@ -748,12 +749,12 @@ Partial Public Class accueil
                 Dim cotetotbarre As Integer
                 ' The value bar and the purchase bar share 240 px in proportion to their totals. A
                 ' value of 300 € against 200 € paid gives 144 px and 96 px.
-                cotetotbarre = (sumcote / (sumcote + sumprix)) * 240
+                cotetotbarre = If(sumcote + sumprix = 0, 0, (sumcote / (sumcote + sumprix)) * 240)
                 value_graph_cote_total.Size = New Size(cotetotbarre, 25)
                 graph_cote_tot.Text = sumcote & "€"
 
                 Dim achattotbarre As Integer
-                achattotbarre = (sumprix / (sumcote + sumprix)) * 240
+                achattotbarre = If(sumcote + sumprix = 0, 0, (sumprix / (sumcote + sumprix)) * 240)
                 value_graph_achat_total.Size = New Size(achattotbarre, 25)
                 graph_achat_tot.Text = sumprix & "€"
 
@@ -838,9 +839,17 @@ Partial Public Class accueil
             End If
         End If
 
+        Finally
         ' Reached from all three branches: too few albums, a zero start year, and the full run.
         NewConn.Close()
+        End Try
 
     End Sub
+
+    Private Function ScalarOrZero(ByVal cmd As OleDbCommand) As Object
+        Dim result As Object = cmd.ExecuteScalar()
+        If IsDBNull(result) Then Return 0
+        Return result
+    End Function
 
 End Class

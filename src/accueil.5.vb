@@ -138,13 +138,13 @@ Partial Public Class accueil
             macommande7.CommandText = "SELECT Lieu FROM LISTE WHERE Titre=?"
             macommande7.Parameters.AddWithValue("@Titre", If([case], ""))
             'Executer requete sql
-            perso1 = macommande4.ExecuteScalar
-            perso2 = macommande5.ExecuteScalar()
-            Dim serie As String = macommande.ExecuteScalar()
-            numero_albumliste = macommande2.ExecuteScalar()
-            dateA = macommande3.ExecuteScalar()
-            prix = macommande6.ExecuteScalar()
-            lieu = macommande7.ExecuteScalar()
+            perso1 = ChampTexte(macommande4.ExecuteScalar)
+            perso2 = ChampTexte(macommande5.ExecuteScalar())
+            Dim serie As String = ChampTexte(macommande.ExecuteScalar())
+            numero_albumliste = ChampTexte(macommande2.ExecuteScalar())
+            dateA = ChampTexte(macommande3.ExecuteScalar())
+            prix = ChampTexte(macommande6.ExecuteScalar())
+            lieu = ChampTexte(macommande7.ExecuteScalar())
             maconnection.Close()
 
             'Output
@@ -176,10 +176,16 @@ Partial Public Class accueil
         End If
     End Sub
 
+    Private Shared Function ChampTexte(ByVal valeur As Object) As String
+        If IsDBNull(valeur) Then Return ""
+        Return CStr(valeur)
+    End Function
+
     '##########################################################
     '##### Creer - Create Event
     '##########################################################
     Private Sub liste_creer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles liste_creer.Click
+        Dim maConnection As System.Data.OleDb.OleDbConnection = Nothing
         Try
             Dim chaineconnection As String
             Dim maconnection1 As System.Data.OleDb.OleDbConnection
@@ -240,7 +246,7 @@ suite:
 
                 'Connection BDD
                 chaineConnection = ("Provider=Microsoft.Jet.OLEDB.4.0;Data Source = .\Resources\Collection.mdb")
-                Dim maConnection As New System.Data.OleDb.OleDbConnection(chaineConnection)
+                maConnection = New System.Data.OleDb.OleDbConnection(chaineConnection)
                 Dim maCommande As New System.Data.OleDb.OleDbCommand
                 Dim maCommande2 As New System.Data.OleDb.OleDbCommand
                 Dim maCommande3 As New System.Data.OleDb.OleDbCommand
@@ -266,8 +272,8 @@ suite:
                     maCommande2.ExecuteNonQuery()
                     Dim n1 As String = maCommande2.ExecuteScalar()
                     ' A series name not yet in SERIES is added with placeholder values. This
-                    ' insert runs before the price and title checks below.
-                    If n1 Is Nothing Then
+                    ' insert is skipped when the price or title checks below reject the entry.
+                    If n1 Is Nothing AndAlso prix <> "" AndAlso titre <> "" Then
                         maCommande4.Connection = maConnection
                         maCommande4.CommandText = "INSERT INTO SERIES VALUES(?,' ','0','0','0','0')"
                         maCommande4.Parameters.AddWithValue("@Serie", If(serie, ""))
@@ -277,10 +283,8 @@ suite:
                     ' cleared the field.
                     If prix = "" Then
                         MsgBox("Vous devez entrer un prix pour cet album à acheter! Si vous n'en avez pas idée, tapez 0", MsgBoxStyle.Exclamation)
-                        create_autor.Show()
                     ElseIf titre = "" Then
                         MsgBox("Vous devez entrer un titre pour cet album!", MsgBoxStyle.Exclamation)
-                        create_autor.Show()
                     Else
                         maCommande3.Connection = maConnection
                         ' OleDb binds "?" placeholders by position and ignores the parameter
@@ -339,6 +343,7 @@ suite:
                 maConnection.Close()
             End If
         Catch
+            If maConnection IsNot Nothing Then maConnection.Close()
             ' This untyped Catch takes any exception from the block, including connection and
             ' licence failures, and always shows the same input-format message.
             MsgBox("Un problème est survenu lors de la création de cet album dans la liste d'achat. Vérifiez que vous avez correctement entré les dates au format jj/mm/aaaa, les valeurs monétaires en décimal et que les champs marqué d'une étoile sont correctement remplis. La base de données de GestiBulles utilise un format qui ne tolère pas le caractère ' . Vérifiez qu'il n'est pas dans un des champs que vous avez remplit. Si le problème persiste, vous pouvez obtenir du support sur le forum. Cliquez sur l'option forum dans le menu Aide.", MsgBoxStyle.Exclamation)
@@ -388,6 +393,7 @@ suite:
         Dim maCommande4 As New System.Data.OleDb.OleDbCommand
 
         'Gestion de la connection
+        Try
         maConnection.Open()
         maCommande.Connection = maConnection
 
@@ -420,6 +426,11 @@ suite:
         ' Keep this one last, since the WHERE placeholder is the ninth "?" in the statement.
         maCommande4.Parameters.AddWithValue("@Ancien", If(case1, ""))
         maCommande4.ExecuteNonQuery()
+        Catch
+            maConnection.Close()
+            MsgBox("Un problème est survenu lors de la modification de cet album. Vérifiez que vous avez correctement entré les dates au format jj/mm/aaaa et les valeurs monétaires en décimal.", MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
 
         'Actualisation des tableaux
         SERIESTableAdapter1.Update(SeriesDataSet2)
@@ -535,9 +546,10 @@ suite:
         Dim converttable2 As Object
         Dim find_titre As String = db_choose_titre.Text
         Dim db As New System.Net.WebClient
-        ' The title is appended to the query string as typed, with no encoding.
-        Dim f As New System.IO.StreamReader(db.OpenRead("http://www.bulles-base.example/base/getalbum.php?titre=" & find_titre & ""))
+        ' The title is encoded before it is appended to the query string.
+        Dim f As New System.IO.StreamReader(db.OpenRead("http://www.bulles-base.example/base/getalbum.php?titre=" & Uri.EscapeDataString(find_titre) & ""))
         getdb = f.ReadToEnd()
+        f.Close()
 
         resultats_box.Items.Clear()
 
@@ -555,10 +567,11 @@ suite:
     Private Sub series_listbox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles series_listbox.SelectedIndexChanged
         Dim serie1 As String = series_listbox.SelectedItem
         Dim db As New System.Net.WebClient
-        Dim f As New System.IO.StreamReader(db.OpenRead("http://www.bulles-base.example/base/getalbums_serie.php?serie=" & serie1 & ""))
+        Dim f As New System.IO.StreamReader(db.OpenRead("http://www.bulles-base.example/base/getalbums_serie.php?serie=" & Uri.EscapeDataString(If(serie1, "")) & ""))
 
         Dim getdb As Object
         getdb = f.ReadToEnd()
+        f.Close()
         Dim getdb2 As Object
         Dim converttable2 As Object
         resultats_box.Items.Clear()
@@ -573,7 +586,7 @@ suite:
 
 
         ' The browser pane shows the series page for the same name used in the album query above.
-        Dim url As New Uri("http://www.bulles-base.example/base/logiciel_serie.php?serie=" & serie1 & "")
+        Dim url As New Uri("http://www.bulles-base.example/base/logiciel_serie.php?serie=" & Uri.EscapeDataString(If(serie1, "")) & "")
         base_webbrowser.Navigate(url)
         base_webbrowser.Update()
 
@@ -588,6 +601,7 @@ suite:
         Dim db As New System.Net.WebClient
         Dim f As New System.IO.StreamReader(db.OpenRead("http://www.bulles-base.example/base/getseries.php?lettre=0"))
         getdb = f.ReadToEnd()
+        f.Close()
 
         series_listbox.Items.Clear()
 
@@ -605,7 +619,7 @@ suite:
         Dim albume As String
         albume = resultats_box.SelectedItem
         ' Selecting a result opens its album page, keyed by the title text shown in the list.
-        Dim url As New Uri("http://www.bulles-base.example/base/info_album.php?titre=" & albume & "")
+        Dim url As New Uri("http://www.bulles-base.example/base/info_album.php?titre=" & Uri.EscapeDataString(If(albume, "")) & "")
         db_result.Navigate(url)
         db_result.Update()
     End Sub
@@ -618,6 +632,7 @@ suite:
         Dim db As New System.Net.WebClient
         Dim f As New System.IO.StreamReader(db.OpenRead("http://www.bulles-base.example/base/getseries.php?lettre=a"))
         getdb = f.ReadToEnd()
+        f.Close()
 
         series_listbox.Items.Clear()
 

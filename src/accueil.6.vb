@@ -15,6 +15,8 @@ Partial Public Class accueil
         CP = New StreamReader(webclient.OpenRead("http://www.gestibulles.example/base/series_sel.php"))
         Dim source As Object
         source = CP.ReadToEnd
+        CP.Close()
+        webclient.Dispose()
         Me.series_listbox.Items.Clear()
         Dim list As Object = Split(Mid(source, 2, Len(source) - 2), """, """)
         For Each titre As Object In list
@@ -67,6 +69,8 @@ Partial Public Class accueil
         CP = New StreamReader(webclient.OpenRead("http://www.gestibulles.example/base/getseries.php?lettre=b"))
         Dim source As Object
         source = CP.ReadToEnd
+        CP.Close()
+        webclient.Dispose()
         Me.series_listbox.Items.Clear()
         Dim list As Object = Split(Mid(source, 2, Len(source) - 2), """, """)
         For Each titre As Object In list
@@ -81,6 +85,8 @@ Partial Public Class accueil
         CP = New StreamReader(webclient.OpenRead("http://www.gestibulles.example/base/getseries.php?lettre=c"))
         Dim source As Object
         source = CP.ReadToEnd
+        CP.Close()
+        webclient.Dispose()
         Me.series_listbox.Items.Clear()
         Dim list As Object = Split(Mid(source, 2, Len(source) - 2), """, """)
         For Each titre As Object In list
@@ -94,6 +100,8 @@ Partial Public Class accueil
         CP = New StreamReader(webclient.OpenRead("http://www.gestibulles.example/base/getseries.php?lettre=d"))
         Dim source As Object
         source = CP.ReadToEnd
+        CP.Close()
+        webclient.Dispose()
         Me.series_listbox.Items.Clear()
         Dim list As Object = Split(Mid(source, 2, Len(source) - 2), """, """)
         For Each titre As Object In list
@@ -107,6 +115,8 @@ Partial Public Class accueil
         CP = New StreamReader(webclient.OpenRead("http://www.gestibulles.example/base/getseries.php?lettre=e"))
         Dim source As Object
         source = CP.ReadToEnd
+        CP.Close()
+        webclient.Dispose()
         Me.series_listbox.Items.Clear()
         Dim list As Object = Split(Mid(source, 2, Len(source) - 2), """, """)
         For Each titre As Object In list
@@ -120,6 +130,8 @@ Partial Public Class accueil
         CP = New StreamReader(webclient.OpenRead("http://www.gestibulles.example/base/getseries.php?lettre=f"))
         Dim source As Object
         source = CP.ReadToEnd
+        CP.Close()
+        webclient.Dispose()
         Me.series_listbox.Items.Clear()
         Dim list As Object = Split(Mid(source, 2, Len(source) - 2), """, """)
         For Each titre As Object In list
@@ -133,6 +145,8 @@ Partial Public Class accueil
         CP = New StreamReader(webclient.OpenRead("http://www.gestibulles.example/base/getseries.php?lettre=g"))
         Dim source As Object
         source = CP.ReadToEnd
+        CP.Close()
+        webclient.Dispose()
         Me.series_listbox.Items.Clear()
         Dim list As Object = Split(Mid(source, 2, Len(source) - 2), """, """)
         For Each titre As Object In list
@@ -146,6 +160,8 @@ Partial Public Class accueil
         CP = New StreamReader(webclient.OpenRead("http://www.gestibulles.example/base/getseries.php?lettre=h"))
         Dim source As Object
         source = CP.ReadToEnd
+        CP.Close()
+        webclient.Dispose()
         Me.series_listbox.Items.Clear()
         Dim list As Object = Split(Mid(source, 2, Len(source) - 2), """, """)
         For Each titre As Object In list
@@ -159,6 +175,8 @@ Partial Public Class accueil
         CP = New StreamReader(webclient.OpenRead("http://www.gestibulles.example/base/getseries.php?lettre=i"))
         Dim source As Object
         source = CP.ReadToEnd
+        CP.Close()
+        webclient.Dispose()
         Me.series_listbox.Items.Clear()
         Dim list As Object = Split(Mid(source, 2, Len(source) - 2), """, """)
         For Each titre As Object In list
@@ -172,6 +190,8 @@ Partial Public Class accueil
         CP = New StreamReader(webclient.OpenRead("http://www.gestibulles.example/base/getseries.php?lettre=j"))
         Dim source As Object
         source = CP.ReadToEnd
+        CP.Close()
+        webclient.Dispose()
         Me.series_listbox.Items.Clear()
         Dim list As Object = Split(Mid(source, 2, Len(source) - 2), """, """)
         For Each titre As Object In list
@@ -185,6 +205,8 @@ Partial Public Class accueil
         CP = New StreamReader(webclient.OpenRead("http://www.gestibulles.example/base/getseries.php?lettre=k"))
         Dim source As Object
         source = CP.ReadToEnd
+        CP.Close()
+        webclient.Dispose()
         Me.series_listbox.Items.Clear()
         Dim list As Object = Split(Mid(source, 2, Len(source) - 2), """, """)
         For Each titre As Object In list
@@ -198,6 +220,8 @@ Partial Public Class accueil
         CP = New StreamReader(webclient.OpenRead("http://www.gestibulles.example/base/getseries.php?lettre=l"))
         Dim source As Object
         source = CP.ReadToEnd
+        CP.Close()
+        webclient.Dispose()
         Me.series_listbox.Items.Clear()
         Dim list As Object = Split(Mid(source, 2, Len(source) - 2), """, """)
         For Each titre As Object In list
@@ -211,6 +235,8 @@ Partial Public Class accueil
         CP = New StreamReader(webclient.OpenRead("http://www.gestibulles.example/base/getseries.php?lettre=m"))
         Dim source As Object
         source = CP.ReadToEnd
+        CP.Close()
+        webclient.Dispose()
         Me.series_listbox.Items.Clear()
         Dim list As Object = Split(Mid(source, 2, Len(source) - 2), """, """)
         For Each titre As Object In list
@@ -224,6 +250,8 @@ Partial Public Class accueil
         CP = New StreamReader(webclient.OpenRead("http://www.gestibulles.example/base/getseries.php?lettre=n"))
         Dim source As Object
         source = CP.ReadToEnd
+        CP.Close()
+        webclient.Dispose()
         Me.series_listbox.Items.Clear()
         Dim list As Object = Split(Mid(source, 2, Len(source) - 2), """, """)
         For Each titre As Object In list
@@ -237,6 +265,8 @@ Partial Public Class accueil
         CP = New StreamReader(webclient.OpenRead("http://www.gestibulles.example/base/getseries.php?lettre=o"))
         Dim source As Object
         source = CP.ReadToEnd
+        CP.Close()
+        webclient.Dispose()
         Me.series_listbox.Items.Clear()
         Dim list As Object = Split(Mid(source, 2, Len(source) - 2), """, """)
         For Each titre As Object In list
@@ -250,6 +280,8 @@ Partial Public Class accueil
         CP = New StreamReader(webclient.OpenRead("http://www.gestibulles.example/base/getseries.php?lettre=p"))
         Dim source As Object
         source = CP.ReadToEnd
+        CP.Close()
+        webclient.Dispose()
         Me.series_listbox.Items.Clear()
         Dim list As Object = Split(Mid(source, 2, Len(source) - 2), """, """)
         For Each titre As Object In list
@@ -263,6 +295,8 @@ Partial Public Class accueil
         CP = New StreamReader(webclient.OpenRead("http://www.gestibulles.example/base/getseries.php?lettre=q"))
         Dim source As Object
         source = CP.ReadToEnd
+        CP.Close()
+        webclient.Dispose()
         Me.series_listbox.Items.Clear()
         Dim list As Object = Split(Mid(source, 2, Len(source) - 2), """, """)
         For Each titre As Object In list
@@ -276,6 +310,8 @@ Partial Public Class accueil
         CP = New StreamReader(webclient.OpenRead("http://www.gestibulles.example/base/getseries.php?lettre=r"))
         Dim source As Object
         source = CP.ReadToEnd
+        CP.Close()
+        webclient.Dispose()
         Me.series_listbox.Items.Clear()
         Dim list As Object = Split(Mid(source, 2, Len(source) - 2), """, """)
         For Each titre As Object In list
@@ -289,6 +325,8 @@ Partial Public Class accueil
         CP = New StreamReader(webclient.OpenRead("http://www.gestibulles.example/base/getseries.php?lettre=s"))
         Dim source As Object
         source = CP.ReadToEnd
+        CP.Close()
+        webclient.Dispose()
         Me.series_listbox.Items.Clear()
         Dim list As Object = Split(Mid(source, 2, Len(source) - 2), """, """)
         For Each titre As Object In list
@@ -302,6 +340,8 @@ Partial Public Class accueil
         CP = New StreamReader(webclient.OpenRead("http://www.gestibulles.example/base/getseries.php?lettre=t"))
         Dim source As Object
         source = CP.ReadToEnd
+        CP.Close()
+        webclient.Dispose()
         Me.series_listbox.Items.Clear()
         Dim list As Object = Split(Mid(source, 2, Len(source) - 2), """, """)
         For Each titre As Object In list
@@ -315,6 +355,8 @@ Partial Public Class accueil
         CP = New StreamReader(webclient.OpenRead("http://www.gestibulles.example/base/getseries.php?lettre=u"))
         Dim source As Object
         source = CP.ReadToEnd
+        CP.Close()
+        webclient.Dispose()
         Me.series_listbox.Items.Clear()
         Dim list As Object = Split(Mid(source, 2, Len(source) - 2), """, """)
         For Each titre As Object In list
@@ -328,6 +370,8 @@ Partial Public Class accueil
         CP = New StreamReader(webclient.OpenRead("http://www.gestibulles.example/base/getseries.php?lettre=v"))
         Dim source As Object
         source = CP.ReadToEnd
+        CP.Close()
+        webclient.Dispose()
         Me.series_listbox.Items.Clear()
         Dim list As Object = Split(Mid(source, 2, Len(source) - 2), """, """)
         For Each titre As Object In list
@@ -341,6 +385,8 @@ Partial Public Class accueil
         CP = New StreamReader(webclient.OpenRead("http://www.gestibulles.example/base/getseries.php?lettre=w"))
         Dim source As Object
         source = CP.ReadToEnd
+        CP.Close()
+        webclient.Dispose()
         Me.series_listbox.Items.Clear()
         Dim list As Object = Split(Mid(source, 2, Len(source) - 2), """, """)
         For Each titre As Object In list

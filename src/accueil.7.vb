@@ -11,6 +11,8 @@ Partial Public Class accueil
         objStreamReader = New StreamReader(objWebClient.OpenRead("http://www.bd-collection.example/base/getseries.php?lettre=x"))
         Dim data As Object
         data = objStreamReader.ReadToEnd()
+        objStreamReader.Close()
+        objWebClient.Dispose()
         series_listbox.Items.Clear()
         Dim items As Object
         items = Split(Mid(data, 2, Len(data) - 2), Chr(34) & ", " & Chr(34))
@@ -26,6 +28,8 @@ Partial Public Class accueil
         objStreamReader = New StreamReader(objWebClient.OpenRead("http://www.bd-collection.example/base/getseries.php?lettre=y"))
         Dim data As Object
         data = objStreamReader.ReadToEnd()
+        objStreamReader.Close()
+        objWebClient.Dispose()
         series_listbox.Items.Clear()
         Dim items As Object
         items = Split(Mid(data, 2, Len(data) - 2), Chr(34) & ", " & Chr(34))
@@ -40,6 +44,8 @@ Partial Public Class accueil
         objStreamReader = New StreamReader(objWebClient.OpenRead("http://www.bd-collection.example/base/getseries.php?lettre=z"))
         Dim data As Object
         data = objStreamReader.ReadToEnd()
+        objStreamReader.Close()
+        objWebClient.Dispose()
         series_listbox.Items.Clear()
         Dim items As Object
         items = Split(Mid(data, 2, Len(data) - 2), Chr(34) & ", " & Chr(34))
@@ -55,6 +61,8 @@ Partial Public Class accueil
         objStreamReader = New StreamReader(objWebClient.OpenRead("http://www.bd-collection.example/base/series_sel.php"))
         Dim data As Object
         data = objStreamReader.ReadToEnd()
+        objStreamReader.Close()
+        objWebClient.Dispose()
         series_listbox.Items.Clear()
         Dim items As Object
         items = Split(Mid(data, 2, Len(data) - 2), Chr(34) & ", " & Chr(34))
@@ -238,9 +246,11 @@ Partial Public Class accueil
         obtFra = Replace(obtFra, "ù", "u")
 
         objWebClient = New WebClient()
-        objStreamReader = New StreamReader(objWebClient.OpenRead("http://www.bd-collection.example/base/upload_album.php?serie=" & sIdFra & "&n=" & sNumero & "&titre=" & sTitreFra & "&scen=" & sScenarFra & "&dess=" & sDessFra & "&dl=" & dl_os & "&editeur=" & sEditeurFra & "&collec=" & sCollecFra & "&planches=" & sPlanche & "&genre=" & sStyleFra & "&user=" & obtFra & ""))
+        objStreamReader = New StreamReader(objWebClient.OpenRead("http://www.bd-collection.example/base/upload_album.php?serie=" & Uri.EscapeDataString(If(sIdFra, "")) & "&n=" & Uri.EscapeDataString(sNumero) & "&titre=" & Uri.EscapeDataString(If(sTitreFra, "")) & "&scen=" & Uri.EscapeDataString(If(sScenarFra, "")) & "&dess=" & Uri.EscapeDataString(If(sDessFra, "")) & "&dl=" & Uri.EscapeDataString(dl_os) & "&editeur=" & Uri.EscapeDataString(If(sEditeurFra, "")) & "&collec=" & Uri.EscapeDataString(If(sCollecFra, "")) & "&planches=" & Uri.EscapeDataString(sPlanche) & "&genre=" & Uri.EscapeDataString(If(sStyleFra, "")) & "&user=" & Uri.EscapeDataString(If(obtFra, "")) & ""))
         Dim data As Object
         data = objStreamReader.ReadToEnd()
+        objStreamReader.Close()
+        objWebClient.Dispose()
         MsgBox(data)
     End Sub
 
@@ -269,22 +279,22 @@ Partial Public Class accueil
                 n_serial = (name_len + 5) * 2537881579968412
                 If n_serial = serial Then
 
+                    Dim DBConnectionString As String
+                    DBConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source = .\Resources\Collection.mdb"
+                    Dim conn As New System.Data.OleDb.OleDbConnection(DBConnectionString)
                     Try
 
 
                         Dim objWebClient As New WebClient()
                         Dim objStreamReader As StreamReader
-                        objStreamReader = New StreamReader(objWebClient.OpenRead("http://www.bd-collection.example/base/download_album.php?titre=" & titre_dl & ""))
+                        objStreamReader = New StreamReader(objWebClient.OpenRead("http://www.bd-collection.example/base/download_album.php?titre=" & Uri.EscapeDataString(titre_dl) & ""))
 
                         Dim data As Object
                         data = objStreamReader.ReadToEnd()
+                        objStreamReader.Close()
+                        objWebClient.Dispose()
 
 
-                        Dim DBConnectionString As String
-                        DBConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source = .\Resources\Collection.mdb"
-
-
-                        Dim conn As New System.Data.OleDb.OleDbConnection(DBConnectionString)
                         Dim comm As New System.Data.OleDb.OleDbCommand
 
                         conn.Open()
@@ -321,10 +331,12 @@ Partial Public Class accueil
 
                         Dim objWebClient_s As New WebClient()
                         Dim objStreamReader_s As StreamReader
-                        objStreamReader_s = New StreamReader(objWebClient_s.OpenRead("http://www.bd-collection.example/base/download_album-scen.php?titre=" & titre_dl & ""))
+                        objStreamReader_s = New StreamReader(objWebClient_s.OpenRead("http://www.bd-collection.example/base/download_album-scen.php?titre=" & Uri.EscapeDataString(titre_dl) & ""))
 
                         Dim data_s As Object
                         data_s = objStreamReader_s.ReadToEnd()
+                        objStreamReader_s.Close()
+                        objWebClient_s.Dispose()
 
                         Dim requete_sc As New OleDbCommand
                         Dim creation_sc As New OleDbCommand
@@ -350,10 +362,12 @@ Partial Public Class accueil
 
                         Dim objWebClient_d As New WebClient()
                         Dim objStreamReader_d As StreamReader
-                        objStreamReader_d = New StreamReader(objWebClient_d.OpenRead("http://www.bd-collection.example/base/download_album-dess.php?titre=" & titre_dl & ""))
+                        objStreamReader_d = New StreamReader(objWebClient_d.OpenRead("http://www.bd-collection.example/base/download_album-dess.php?titre=" & Uri.EscapeDataString(titre_dl) & ""))
 
                         Dim data_d As Object
                         data_d = objStreamReader_d.ReadToEnd()
+                        objStreamReader_d.Close()
+                        objWebClient_d.Dispose()
 
                         Dim requete_de As New OleDbCommand
                         Dim creation_de As New OleDbCommand
@@ -412,6 +426,8 @@ Partial Public Class accueil
 
                     Catch
                         MsgBox("Une erreur est survenue dans le téléchargement. Vérifiez votre connexion à Internet et si l'album n'est pas déja présent dans votre collection. Si le problème persiste, contactez le support.", MsgBoxStyle.Critical)
+                    Finally
+                        conn.Close()
                     End Try
                 Else
                     is_gbu = Registry.CurrentUser

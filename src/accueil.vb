@@ -50,7 +50,7 @@ Partial Public Class accueil
         Else
             nbr_liste.Text = scrout_liste & " Albums à acheter"
         End If
-        If scrout_budget Is Nothing Then
+        If scrout_budget Is Nothing OrElse IsDBNull(scrout_budget) Then
             budgetliste.Text = ""
         Else
             budgetliste.Text = "Budget nécessaire à cette liste : " & scrout_budget & "€"
@@ -586,10 +586,10 @@ Partial Public Class accueil
             Dim res_scenaristes As Integer = CInt(srccommand_scenaristes.ExecuteScalar)
             Dim res_dessinateurs As Integer = CInt(srccommand_dessinateurs.ExecuteScalar)
             Dim res_dess_scenaristes As Integer = CInt(srccommand_dess_scenaristes.ExecuteScalar)
-            Dim res_nbr_planches_moyen As Integer = CInt(srccommand_nbr_planches_moyen.ExecuteScalar)
-            Dim res_nbr_planches_total As Integer = CInt(srccommand_nbr_planches_total.ExecuteScalar)
-            Dim res_cote_total As Integer = CInt(scrcommand_cote_total.ExecuteScalar)
-            Dim res_achat_total As Integer = CInt(scrcommand_achat_total.ExecuteScalar)
+            Dim res_nbr_planches_moyen As Integer = CInt(ScalarOrZero(srccommand_nbr_planches_moyen))
+            Dim res_nbr_planches_total As Integer = CInt(ScalarOrZero(srccommand_nbr_planches_total))
+            Dim res_cote_total As Integer = CInt(ScalarOrZero(scrcommand_cote_total))
+            Dim res_achat_total As Integer = CInt(ScalarOrZero(scrcommand_achat_total))
             Dim scrout_editeur_casterman As String = CStr(srccommand_editeur_casterman.ExecuteScalar)
             Dim scrout_editeur_dupuis As String = CStr(srccommand_editeur_dupuis.ExecuteScalar)
             Dim scrout_editeur_dargaud As String = CStr(srccommand_editeur_dargaud.ExecuteScalar)
@@ -745,25 +745,27 @@ Partial Public Class accueil
             Dim series_par_auteur As Single
             series_par_auteur = numrows_sf / numrows_des
             Dim nbr_planches_par_serie As Integer
-            nbr_planches_par_serie = CInt(res_nbr_planches_total / numrows_sf)
+            If numrows_sf > 0 Then nbr_planches_par_serie = CInt(res_nbr_planches_total / numrows_sf)
             Dim valeur_achat_par_album As Integer
             Dim valeur_cote_par_album As Integer
             valeur_achat_par_album = CInt(res_achat_total / numrows)
             valeur_cote_par_album = CInt(res_cote_total / numrows)
             Dim valeur_achat_par_serie As Integer
             Dim valeur_cote_par_serie As Integer
-            valeur_achat_par_serie = CInt(res_achat_total / numrows_sf)
-            valeur_cote_par_serie = CInt(res_cote_total / numrows_sf)
+            If numrows_sf > 0 Then
+                valeur_achat_par_serie = CInt(res_achat_total / numrows_sf)
+                valeur_cote_par_serie = CInt(res_cote_total / numrows_sf)
+            End If
             achatparalbum.Text = "Valeur moyenne d'un album à l'achat : " & valeur_achat_par_album & "€"
             achatparserie.Text = "Valeur moyenne d'une série à l'achat : " & valeur_achat_par_serie & "€"
             coteparalbum.Text = "Valeur moyenne d'un album à la cote : " & valeur_cote_par_album & "€"
             coteparserie.Text = "Valeur moyenne d'une série à la cote : " & valeur_cote_par_serie & "€"
             Dim largeur_graph_cote As Integer
-            largeur_graph_cote = CInt(res_cote_total / (res_cote_total + res_achat_total) * 240)
+            If res_cote_total + res_achat_total <> 0 Then largeur_graph_cote = CInt(res_cote_total / (res_cote_total + res_achat_total) * 240)
             value_graph_cote_total.Size = New Size(largeur_graph_cote, 25)
             graph_cote_tot.Text = res_cote_total & "€"
             Dim largeur_graph_achat As Integer
-            largeur_graph_achat = CInt(res_achat_total / (res_cote_total + res_achat_total) * 240)
+            If res_cote_total + res_achat_total <> 0 Then largeur_graph_achat = CInt(res_achat_total / (res_cote_total + res_achat_total) * 240)
             value_graph_achat_total.Size = New Size(largeur_graph_achat, 25)
             graph_achat_tot.Text = res_achat_total & "€"
             'conversion en texte des differents resutats
@@ -832,6 +834,8 @@ Partial Public Class accueil
         Dim client As New System.Net.WebClient
         Dim stream As New StreamReader(client.OpenRead("http://www.bd-catalogue.example/base/series_sel.php"))
         Dim data As Object = stream.ReadToEnd
+        stream.Close()
+        client.Dispose()
         series_listbox.Items.Clear()
         Dim lines As Object
         lines = Split(Mid(data, 2, Len(data) - 2), Chr(34) & ", " & Chr(34))

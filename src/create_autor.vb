@@ -22,6 +22,7 @@ Public Class create_autor
 
         Dim cmd As New OleDb.OleDbCommand()
         conn.Open()
+        Try
         cmd.Connection = conn
         ' With no column list, values bind by position to the AUTEURS columns. OLE DB ignores the
         ' "?" names, so these five calls must follow that column order.
@@ -32,7 +33,9 @@ Public Class create_autor
         cmd.Parameters.AddWithValue("?", fan_death)
         cmd.Parameters.AddWithValue("?", fan_etat)
         cmd.ExecuteNonQuery()
-        conn.Close()
+        Finally
+            conn.Close()
+        End Try
 
         Me.Hide()
 

@@ -35,13 +35,20 @@ Public Class sql
                 conn_string = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source = .\Resources\Collection.mdb"
                 open_conn = New OleDb.OleDbConnection(conn_string)
                 command_db = New OleDb.OleDbCommand
-                open_conn.Open()
-                command_db.Connection = open_conn
-                command_db.CommandText = request
-                ' Only an affected-row count comes back and it is ignored, so a SELECT shows
-                ' nothing.
-                command_db.ExecuteNonQuery()
-                MsgBox("Votre requête a bien été effectuée, toutefois, GestiBulles ne peut pas verifier si elle a produit l'effet escompté, nous vous conseillons donc de revenir à l'affichage de la collection, de rafraichir et de vérifier si cela s'est bien produit.", MsgBoxStyle.Information)
+                Try
+                    open_conn.Open()
+                    command_db.Connection = open_conn
+                    command_db.CommandText = request
+                    ' Only an affected-row count comes back and it is ignored, so a SELECT shows
+                    ' nothing.
+                    command_db.ExecuteNonQuery()
+                    MsgBox("Votre requête a bien été effectuée, toutefois, GestiBulles ne peut pas verifier si elle a produit l'effet escompté, nous vous conseillons donc de revenir à l'affichage de la collection, de rafraichir et de vérifier si cela s'est bien produit.", MsgBoxStyle.Information)
+                Catch ex As OleDbException
+                    MsgBox("Votre requête n'a pas pu être executée : " & ex.Message, MsgBoxStyle.Critical)
+                Finally
+                    command_db.Dispose()
+                    open_conn.Dispose()
+                End Try
             Else
                 MsgBox("Votre requête n'a pas été executée.", MsgBoxStyle.Information)
                 Exit Sub

@@ -20,12 +20,12 @@ Partial Public Class accueil
         ' time this event fires, the user has already confirmed any overwrite in the dialog.
         Dim GenerateFile As FileStream = New FileStream(NomDuFichier, FileMode.Create, FileAccess.Write)
         ' Built on a Stream with no encoding given, the StreamWriter writes UTF-8 without a byte
-        ' order mark. The page itself declares no charset.
+        ' order mark. The page declares that charset in a meta tag.
         Dim Writer As StreamWriter = New StreamWriter(CType(GenerateFile, Stream))
 
         'On ecrit au sein du fichier
         '   296 = HTML
-        Writer.WriteLine("<html><head><title>Mes albums</title></head><body>")
+        Writer.WriteLine("<html><head><meta http-equiv=""Content-Type"" content=""text/html; charset=utf-8""><title>Mes albums</title></head><body>")
 
         '   300 = Tableau
         Writer.WriteLine("<center><table border=""1""><tr>" & _
@@ -61,6 +61,7 @@ Partial Public Class accueil
         ' the executable. The Jet 4.0 provider exists only for 32-bit processes.
         Dim source As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source = .\Resources\Collection.mdb"
         Dim connexion As OleDbConnection = New OleDbConnection(source)
+        Try
         requete = New OleDbCommand
         ' The header rows are already in the file when the connection opens. If Open or the query
         ' throws, the file keeps only that partial content.
@@ -78,8 +79,8 @@ Partial Public Class accueil
         ' containing only its header row.
         While request.Read 'Tant que l'on peut lire
             ' GetValue returns an Object that is implicitly converted to String. A DBNull field
-            ' cannot be converted and raises InvalidCastException, so every column read here must
-            ' hold a value.
+            ' cannot be converted and raises InvalidCastException, so every column read here but the
+            ' last four must hold a value.
             valeur = request.GetValue(0)
             ' Replace is case-sensitive by default, so only lowercase accented letters are
             ' targeted. Uppercase forms such as É are left as they are. Example: "Thérèse" becomes
@@ -89,15 +90,15 @@ Partial Public Class accueil
             Dim remp3 As String = Replace(remp2, "à", "a")
             Dim remp4 As String = Replace(remp3, "ê", "e")
             Dim remp4bis As String = Replace(remp4, "ë", "e")
-            Dim remp5 As String = Replace(remp4, "ï", "i")
+            Dim remp5 As String = Replace(remp4bis, "ï", "i")
             Dim remp6 As String = Replace(remp5, "î", "i")
-            Dim remp7 As String = Replace(remp5, "ç", "c")
+            Dim remp7 As String = Replace(remp6, "ç", "c")
             Dim remp8 As String = Replace(remp7, "ô", "o")
             Dim remp9 As String = Replace(remp8, "ù", "u")
 
             ' This row opens here and is closed only by the last cell, so the 19 cells written per
             ' row must stay in step with the header.
-            Writer.WriteLine("<tr><td>" & remp9 & "</td>")
+            Writer.WriteLine("<tr><td>" & EncodeHtml(remp9) & "</td>")
             Dim valeur2 As String
 
             ' The number column is written as read, with no letter replacement. Numbers and dates
@@ -123,11 +124,12 @@ Partial Public Class accueil
             remp9cat = Replace(remp4cat, "à", "a")
             remp8cat = Replace(remp9cat, "ê", "e")
             remp7cat = Replace(remp8cat, "ë", "e")
-            remp6cat = Replace(remp8cat, "ï", "i")
+            remp6cat = Replace(remp7cat, "ï", "i")
             remp5cat = Replace(remp6cat, "î", "i")
-            remp13cat = Replace(remp6cat, "ç", "c")
+            remp13cat = Replace(remp5cat, "ç", "c")
             remp3cat = Replace(remp13cat, "ô", "o")
-            Writer.WriteLine("<td>" & remp3cat & "</td>") 'Titre
+            remp10cat = Replace(remp3cat, "ù", "u")
+            Writer.WriteLine("<td>" & EncodeHtml(remp10cat) & "</td>") 'Titre
 
             Dim valeur4 As String
             Dim remp3g As String
@@ -142,12 +144,12 @@ Partial Public Class accueil
             remp3g = Replace(remp4bisg, "à", "a")
             remp5g = Replace(remp3g, "ê", "e")
             remp6g = Replace(remp5g, "ë", "e")
-            remp7cat = Replace(remp5g, "ï", "i")
+            remp7cat = Replace(remp6g, "ï", "i")
             remp8cat = Replace(remp7cat, "î", "i")
-            remp5cat = Replace(remp7cat, "ç", "c")
+            remp5cat = Replace(remp8cat, "ç", "c")
             remp9cat = Replace(remp5cat, "ô", "o")
             remp10cat = Replace(remp9cat, "ù", "u")
-            Writer.WriteLine("<td>" & remp10cat & "</td>") 'Scénariste
+            Writer.WriteLine("<td>" & EncodeHtml(remp10cat) & "</td>") 'Scénariste
 
             Dim valeur5 As String
             Dim remp3N As String
@@ -162,12 +164,12 @@ Partial Public Class accueil
             remp4bisN = Replace(remp4N, "à", "a")
             remp5N = Replace(remp4bisN, "ê", "e")
             remp6N = Replace(remp5N, "ë", "e")
-            remp7cat = Replace(remp5N, "ï", "i")
+            remp7cat = Replace(remp6N, "ï", "i")
             remp8cat = Replace(remp7cat, "î", "i")
-            remp5cat = Replace(remp7cat, "ç", "c")
+            remp5cat = Replace(remp8cat, "ç", "c")
             remp9cat = Replace(remp5cat, "ô", "o")
             remp10cat = Replace(remp9cat, "ù", "u")
-            Writer.WriteLine("<td>" & remp10cat & "</td>") 'Dessinateur
+            Writer.WriteLine("<td>" & EncodeHtml(remp10cat) & "</td>") 'Dessinateur
 
             ' DL, edition, purchase price and purchase date are copied without replacement, as are
             ' Planches and Cote further down.
@@ -177,7 +179,7 @@ Partial Public Class accueil
 
             Dim valeur7 As String
             valeur7 = request.GetValue(6)
-            Writer.WriteLine("<td>" & valeur7 & "</td>") 'Edition
+            Writer.WriteLine("<td>" & EncodeHtml(valeur7) & "</td>") 'Edition
 
             Dim valeur8 As String
             valeur8 = request.GetValue(7)
@@ -194,12 +196,12 @@ Partial Public Class accueil
             Dim remp4bised As String = Replace(remp4ed, "à", "a")
             Dim remp5ed As String = Replace(remp4bised, "ê", "e")
             Dim remp6ed As String = Replace(remp5ed, "ë", "e")
-            Dim remp7ed As String = Replace(remp5ed, "ï", "i")
+            Dim remp7ed As String = Replace(remp6ed, "ï", "i")
             Dim remp8ed As String = Replace(remp7ed, "î", "i")
-            Dim remp5ed0 As String = Replace(remp7ed, "ç", "c")
+            Dim remp5ed0 As String = Replace(remp8ed, "ç", "c")
             Dim remp9ed As String = Replace(remp5ed0, "ô", "o")
             Dim remp10ed As String = Replace(remp9ed, "ù", "u")
-            Writer.WriteLine("<td>" & remp10ed & "</td>") 'Lieu d'achat
+            Writer.WriteLine("<td>" & EncodeHtml(remp10ed) & "</td>") 'Lieu d'achat
 
             Dim valeur11 As String
             valeur11 = request.GetValue(10)
@@ -208,12 +210,12 @@ Partial Public Class accueil
             Dim remp4bisc As String = Replace(remp4cat0, "à", "a")
             Dim remp5cat0 As String = Replace(remp4bisc, "ê", "e")
             Dim remp6cat0 As String = Replace(remp5cat0, "ë", "e")
-            Dim remp7cat0 As String = Replace(remp5cat0, "ï", "i")
+            Dim remp7cat0 As String = Replace(remp6cat0, "ï", "i")
             Dim remp8cat0 As String = Replace(remp7cat0, "î", "i")
-            Dim remp11cat0 As String = Replace(remp7cat0, "ç", "c")
+            Dim remp11cat0 As String = Replace(remp8cat0, "ç", "c")
             Dim remp9cat0 As String = Replace(remp11cat0, "ô", "o")
             Dim remp10cat0 As String = Replace(remp9cat0, "ù", "u")
-            Writer.WriteLine("<td>" & remp10cat0 & "</td>") 'Editeur
+            Writer.WriteLine("<td>" & EncodeHtml(remp10cat0) & "</td>") 'Editeur
 
             Dim valeur12 As String
             Dim remp3S As String
@@ -228,12 +230,12 @@ Partial Public Class accueil
             remp4bisS = Replace(remp4S, "à", "a")
             remp5S = Replace(remp4bisS, "ê", "e")
             remp6S = Replace(remp5S, "ë", "e")
-            remp7cat = Replace(remp5S, "ï", "i")
+            remp7cat = Replace(remp6S, "ï", "i")
             remp8cat = Replace(remp7cat, "î", "i")
-            remp5cat = Replace(remp7cat, "ç", "c")
+            remp5cat = Replace(remp8cat, "ç", "c")
             remp9cat = Replace(remp5cat, "ô", "o")
             remp10cat = Replace(remp9cat, "ù", "u")
-            Writer.WriteLine("<td>" & remp10cat & "</td>") 'Collection
+            Writer.WriteLine("<td>" & EncodeHtml(remp10cat) & "</td>") 'Collection
 
             Dim valeur13 As String
             valeur13 = request.GetValue(12)
@@ -256,12 +258,12 @@ Partial Public Class accueil
             remp4bisStyle = Replace(remp4Style, "à", "a")
             remp5Style = Replace(remp4bisStyle, "ê", "e")
             remp6Style = Replace(remp5Style, "ë", "e")
-            remp7cat = Replace(remp5Style, "ï", "i")
+            remp7cat = Replace(remp6Style, "ï", "i")
             remp8cat = Replace(remp7cat, "î", "i")
-            remp5cat = Replace(remp7cat, "ç", "c")
+            remp5cat = Replace(remp8cat, "ç", "c")
             remp9cat = Replace(remp5cat, "ô", "o")
             remp10cat = Replace(remp9cat, "ù", "u")
-            Writer.WriteLine("<td>" & remp10cat & "</td>")
+            Writer.WriteLine("<td>" & EncodeHtml(remp10cat) & "</td>")
 
             Dim valeur16 As String
             Dim remp3v As String
@@ -270,18 +272,18 @@ Partial Public Class accueil
             Dim remp5v As String
             Dim remp6v As String
 
-            valeur16 = request.GetValue(15)
+            valeur16 = Convert.ToString(request.GetValue(15))
             remp3v = Replace(valeur16, "è", "e")
             remp4v = Replace(remp3v, "é", "e")
             remp4bisv = Replace(remp4v, "à", "a")
             remp5v = Replace(remp4bisv, "ê", "e")
             remp6v = Replace(remp5v, "ë", "e")
-            remp7cat = Replace(remp5v, "ï", "i")
+            remp7cat = Replace(remp6v, "ï", "i")
             remp8cat = Replace(remp7cat, "î", "i")
-            remp5cat = Replace(remp7cat, "ç", "c")
+            remp5cat = Replace(remp8cat, "ç", "c")
             remp9cat = Replace(remp5cat, "ô", "o")
             remp10cat = Replace(remp9cat, "ù", "u")
-            Writer.WriteLine("<td>" & remp10cat & "</td>")
+            Writer.WriteLine("<td>" & EncodeHtml(remp10cat) & "</td>")
 
             Dim valeur17 As String
             Dim remp3w As String
@@ -290,18 +292,18 @@ Partial Public Class accueil
             Dim remp5w As String
             Dim remp6w As String
 
-            valeur17 = request.GetValue(16)
+            valeur17 = Convert.ToString(request.GetValue(16))
             remp3w = Replace(valeur17, "è", "e")
             remp4w = Replace(remp3w, "é", "e")
             remp4bisw = Replace(remp4w, "à", "a")
             remp5w = Replace(remp4bisw, "ê", "e")
             remp6w = Replace(remp5w, "ë", "e")
-            remp7cat = Replace(remp5w, "ï", "i")
+            remp7cat = Replace(remp6w, "ï", "i")
             remp8cat = Replace(remp7cat, "î", "i")
-            remp5cat = Replace(remp7cat, "ç", "c")
+            remp5cat = Replace(remp8cat, "ç", "c")
             remp9cat = Replace(remp5cat, "ô", "o")
             remp10cat = Replace(remp9cat, "ù", "u")
-            Writer.WriteLine("<td>" & remp10cat & "</td>")
+            Writer.WriteLine("<td>" & EncodeHtml(remp10cat) & "</td>")
 
             Dim valeur18 As String
             Dim remp3x As String
@@ -310,18 +312,18 @@ Partial Public Class accueil
             Dim remp5x As String
             Dim remp6x As String
 
-            valeur18 = request.GetValue(17)
+            valeur18 = Convert.ToString(request.GetValue(17))
             remp3x = Replace(valeur18, "è", "e")
             remp4x = Replace(remp3x, "é", "e")
             remp4bisx = Replace(remp4x, "à", "a")
             remp5x = Replace(remp4bisx, "ê", "e")
             remp6x = Replace(remp5x, "ë", "e")
-            remp7cat = Replace(remp5x, "ï", "i")
+            remp7cat = Replace(remp6x, "ï", "i")
             remp8cat = Replace(remp7cat, "î", "i")
-            remp5cat = Replace(remp7cat, "ç", "c")
+            remp5cat = Replace(remp8cat, "ç", "c")
             remp9cat = Replace(remp5cat, "ô", "o")
             remp10cat = Replace(remp9cat, "ù", "u")
-            Writer.WriteLine("<td>" & remp10cat & "</td>")
+            Writer.WriteLine("<td>" & EncodeHtml(remp10cat) & "</td>")
 
             Dim valeur19 As String
             Dim remp3y As String
@@ -330,18 +332,18 @@ Partial Public Class accueil
             Dim remp5y As String
             Dim remp6y As String
 
-            valeur19 = request.GetValue(18)
+            valeur19 = Convert.ToString(request.GetValue(18))
             remp3y = Replace(valeur19, "è", "e")
             remp4y = Replace(remp3y, "é", "e")
             remp4bisy = Replace(remp4y, "à", "a")
             remp5y = Replace(remp4bisy, "ê", "e")
             remp6y = Replace(remp5y, "ë", "e")
-            remp7cat = Replace(remp5y, "ï", "i")
+            remp7cat = Replace(remp6y, "ï", "i")
             remp8cat = Replace(remp7cat, "î", "i")
-            remp5cat = Replace(remp7cat, "ç", "c")
+            remp5cat = Replace(remp8cat, "ç", "c")
             remp9cat = Replace(remp5cat, "ô", "o")
             remp10cat = Replace(remp9cat, "ù", "u")
-            Writer.WriteLine("<td>" & remp10cat & "</td></tr>")
+            Writer.WriteLine("<td>" & EncodeHtml(remp10cat) & "</td></tr>")
         End While
         Writer.WriteLine("</table><br><br>")
 
@@ -363,6 +365,10 @@ Partial Public Class accueil
         ' Closing the writer also closes the FileStream under it, which ends the file.
         Writer.Close()
         GenerateFile.Close()
+        Finally
+            Writer.Close()
+            connexion.Close()
+        End Try
 
         'Pour avertir l'utilisateur, on affiche une boxMessage
         MsgBox("Exportation effectuée avec succès!")

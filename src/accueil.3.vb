@@ -800,6 +800,7 @@ Partial Public Class accueil
 
         'OPERATIONS
         couteurauteur.Open()
+        Try
         exeaccesauteurs.Connection = couteurauteur
         ' Values go to the AUTEURS columns by position: name, first name, birth, death, then the
         ' value from choose_etat.
@@ -810,7 +811,9 @@ Partial Public Class accueil
         exeaccesauteurs.Parameters.AddWithValue("?", deces_auteur)
         exeaccesauteurs.Parameters.AddWithValue("?", commentaires_auteur)
         exeaccesauteurs.ExecuteNonQuery()
-        couteurauteur.Close()
+        Finally
+            couteurauteur.Close()
+        End Try
 
         modif_auteur.Enabled = False
         supp_auteur.Enabled = False

@@ -8,6 +8,7 @@ Public Class StartTests
             Assert.Equal({"Albums", "Séries", "Auteurs", "Para BD", "Liste d'achat", "Statistiques", "Base Commune"},
                          window.screen_selecter.TabPages.Cast(Of TabPage)().Select(Function(t) t.Text).ToArray())
             Assert.Same(window.TabAlbums, window.screen_selecter.SelectedTab)
+            Assert.Equal("", window.budgetliste.Text)
         End Using
     End Sub
 

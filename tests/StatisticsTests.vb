@@ -61,6 +61,20 @@ Public Class StatisticsTests
     End Sub
 
     <Fact>
+    Public Sub AlbumsBoughtAndRatedAtZeroGiveEmptyValueBars()
+        Using session As New UserSession()
+            session.Collection.Execute("INSERT INTO SERIES VALUES('Tintin', 'Aventure', 0, 0, 0, 0)")
+            For i = 1 To 5
+                session.Collection.Execute($"INSERT INTO ALBUMS VALUES('Tintin', {i}, 'Tome {i}', 'Hergé', 'Hergé', '01/01/1950', 'EO', '0', '05/03/{Y}', 'Paris', 'Casterman', '', 62, '0', 'Aventure', '', '', '', '', '')")
+            Next
+            Dim w = session.Window
+            UserSession.Raise(w.Calc_stats, "Click")
+            Assert.Equal({"Valeur totale de la collection à l'achat : 0€", "0€"}, {w.achattotal.Text, w.graph_cote_tot.Text})
+            Assert.Equal({0, 0}, {w.value_graph_cote_total.Width, w.value_graph_achat_total.Width})
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub CalcStatsRefusesFewerThanFiveAlbums()
         Using session As New UserSession()
             session.Collection.Execute("INSERT INTO ALBUMS (Titre) VALUES('Tintin au Congo')")

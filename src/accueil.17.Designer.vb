@@ -1,4 +1,0 @@
-Partial Class accueil
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -28,8 +28,8 @@ Partial Public Class accueil
         aStreamWriter.WriteLine("Serie;N;Titre;Scenariste;Dessinateur;DL;Edition;Prix Achat;Date Achat;Lieu Achat;Editeur;Collection;Planches;Cote;Style;" & _
         "Commentaires;Perso1;Perso2;Perso3")
 
-        Dim fournitures_reparation As OleDbDataReader
-        Dim invoiceCmd As OleDbCommand
+        Dim lecteur_albums As OleDbDataReader
+        Dim commande_albums As OleDbCommand
 
         Dim chemin_acces As String
         ' This resets the working directory so the relative Data Source below resolves against the
@@ -39,27 +39,27 @@ Partial Public Class accueil
         chemin_acces = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source = .\Resources\Collection.mdb"
 
         monConnexion = New OleDbConnection(chemin_acces)
-        invoiceCmd = New OleDbCommand
+        commande_albums = New OleDbCommand
 
         monConnexion.Open()
 
-        invoiceCmd.Connection = monConnexion
+        commande_albums.Connection = monConnexion
 
         'Requete SQL
-        invoiceCmd.CommandText = "SELECT * FROM ALBUMS ORDER BY Série, Numero, Titre"
+        commande_albums.CommandText = "SELECT * FROM ALBUMS ORDER BY Série, Numero, Titre"
 
         'On "remplit" le lecteur à partir de la requête
-        fournitures_reparation = invoiceCmd.ExecuteReader()
+        lecteur_albums = commande_albums.ExecuteReader()
 
 
         ' Columns are read by position from SELECT *, so the first nineteen columns of ALBUMS must
         ' stay in the order of the header line; reordering the table shifts every field in the
         ' output.
-        While (fournitures_reparation.Read())
+        While (lecteur_albums.Read())
 
             'On remplit la connexion
 
-            Dim serie As String = fournitures_reparation.GetValue(0)
+            Dim serie As String = lecteur_albums.GetValue(0)
             ' Replace compares case-sensitively, so only lowercase accents are stripped: "Thérèse"
             ' becomes "Therese", but "École" keeps its "É".
             Dim serie_1 As String = Replace(serie, "è", "e")
@@ -75,9 +75,9 @@ Partial Public Class accueil
 
             ' The number is not stripped of accents. Its text comes from the stored value as it
             ' is.
-            Dim numero As String = fournitures_reparation.GetValue(1)
+            Dim numero As String = lecteur_albums.GetValue(1)
 
-            Dim titre As String = fournitures_reparation.GetValue(2)
+            Dim titre As String = lecteur_albums.GetValue(2)
             ' The title chain strips ù as well, in both exports.
             Dim titre_1 As String = Replace(titre, "è", "e")
             Dim titre_2 As String = Replace(titre_1, "é", "e")
@@ -90,7 +90,7 @@ Partial Public Class accueil
             Dim titre_9 As String = Replace(titre_8, "ô", "o")
             Dim titre_10 As String = Replace(titre_9, "ù", "u")
 
-            Dim scenariste As String = fournitures_reparation.GetValue(3)
+            Dim scenariste As String = lecteur_albums.GetValue(3)
             Dim scenariste_1 As String = Replace(scenariste, "è", "e")
             Dim scenariste_2 As String = Replace(scenariste_1, "é", "e")
             Dim scenariste_3 As String = Replace(scenariste_2, "à", "a")
@@ -102,7 +102,7 @@ Partial Public Class accueil
             Dim scenariste_9 As String = Replace(scenariste_8, "ô", "o")
             Dim scenariste_10 As String = Replace(scenariste_9, "ù", "u")
 
-            Dim dessinateur As String = fournitures_reparation.GetValue(4)
+            Dim dessinateur As String = lecteur_albums.GetValue(4)
             Dim dessinateur_1 As String = Replace(dessinateur, "è", "e")
             Dim dessinateur_2 As String = Replace(dessinateur_1, "é", "e")
             Dim dessinateur_3 As String = Replace(dessinateur_2, "à", "a")
@@ -116,12 +116,12 @@ Partial Public Class accueil
 
             ' These four values go through the current culture when converted to String, so
             ' decimal and date formats follow the machine's regional settings.
-            Dim dl As String = fournitures_reparation.GetValue(5)
-            Dim edition As String = fournitures_reparation.GetValue(6)
-            Dim prix_achat As String = fournitures_reparation.GetValue(7)
-            Dim date_achat As String = fournitures_reparation.GetValue(8)
+            Dim dl As String = lecteur_albums.GetValue(5)
+            Dim edition As String = lecteur_albums.GetValue(6)
+            Dim prix_achat As String = lecteur_albums.GetValue(7)
+            Dim date_achat As String = lecteur_albums.GetValue(8)
 
-            Dim lieu_achat As String = fournitures_reparation.GetValue(9)
+            Dim lieu_achat As String = lecteur_albums.GetValue(9)
             Dim lieu_achat_1 As String = Replace(lieu_achat, "è", "e")
             Dim lieu_achat_2 As String = Replace(lieu_achat_1, "é", "e")
             Dim lieu_achat_3 As String = Replace(lieu_achat_2, "à", "a")
@@ -133,7 +133,7 @@ Partial Public Class accueil
             Dim lieu_achat_9 As String = Replace(lieu_achat_8, "ô", "o")
             Dim lieu_achat_10 As String = Replace(lieu_achat_9, "ù", "u")
 
-            Dim editeur As String = fournitures_reparation.GetValue(10)
+            Dim editeur As String = lecteur_albums.GetValue(10)
             Dim editeur_1 As String = Replace(editeur, "è", "e")
             Dim editeur_2 As String = Replace(editeur_1, "é", "e")
             Dim editeur_3 As String = Replace(editeur_2, "à", "a")
@@ -145,7 +145,7 @@ Partial Public Class accueil
             Dim editeur_9 As String = Replace(editeur_8, "ô", "o")
             Dim editeur_10 As String = Replace(editeur_9, "ù", "u")
 
-            Dim collection_album As String = fournitures_reparation.GetValue(11)
+            Dim collection_album As String = lecteur_albums.GetValue(11)
             Dim collection_album_1 As String = Replace(collection_album, "è", "e")
             Dim collection_album_2 As String = Replace(collection_album_1, "é", "e")
             Dim collection_album_3 As String = Replace(collection_album_2, "à", "a")
@@ -157,11 +157,11 @@ Partial Public Class accueil
             Dim collection_album_9 As String = Replace(collection_album_8, "ô", "o")
             Dim collection_album_10 As String = Replace(collection_album_9, "ù", "u")
 
-            Dim planches As String = fournitures_reparation.GetValue(12)
+            Dim planches As String = lecteur_albums.GetValue(12)
 
-            Dim cote As String = fournitures_reparation.GetValue(13)
+            Dim cote As String = lecteur_albums.GetValue(13)
 
-            Dim style As String = fournitures_reparation.GetValue(14)
+            Dim style As String = lecteur_albums.GetValue(14)
             Dim style_1 As String = Replace(style, "è", "e")
             Dim style_2 As String = Replace(style_1, "é", "e")
             Dim style_3 As String = Replace(style_2, "à", "a")
@@ -173,7 +173,7 @@ Partial Public Class accueil
             Dim style_9 As String = Replace(style_8, "ô", "o")
             Dim style_10 As String = Replace(style_9, "ù", "u")
 
-            Dim commentaires As String = fournitures_reparation.GetValue(15).ToString()
+            Dim commentaires As String = lecteur_albums.GetValue(15).ToString()
             Dim commentaires_1 As String = Replace(commentaires, "è", "e")
             Dim commentaires_2 As String = Replace(commentaires_1, "é", "e")
             Dim commentaires_3 As String = Replace(commentaires_2, "à", "a")
@@ -185,7 +185,7 @@ Partial Public Class accueil
             Dim commentaires_9 As String = Replace(commentaires_8, "ô", "o")
             Dim commentaires_10 As String = Replace(commentaires_9, "ù", "u")
 
-            Dim perso1 As String = fournitures_reparation.GetValue(16).ToString()
+            Dim perso1 As String = lecteur_albums.GetValue(16).ToString()
             Dim perso1_1 As String = Replace(perso1, "è", "e")
             Dim perso1_2 As String = Replace(perso1_1, "é", "e")
             Dim perso1_3 As String = Replace(perso1_2, "à", "a")
@@ -197,7 +197,7 @@ Partial Public Class accueil
             Dim perso1_9 As String = Replace(perso1_8, "ô", "o")
             Dim perso1_10 As String = Replace(perso1_9, "ù", "u")
 
-            Dim perso2 As String = fournitures_reparation.GetValue(17).ToString()
+            Dim perso2 As String = lecteur_albums.GetValue(17).ToString()
             Dim perso2_1 As String = Replace(perso2, "è", "e")
             Dim perso2_2 As String = Replace(perso2_1, "é", "e")
             Dim perso2_3 As String = Replace(perso2_2, "à", "a")
@@ -209,7 +209,7 @@ Partial Public Class accueil
             Dim perso2_9 As String = Replace(perso2_8, "ô", "o")
             Dim perso2_10 As String = Replace(perso2_9, "ù", "u")
 
-            Dim perso3 As String = fournitures_reparation.GetValue(18).ToString()
+            Dim perso3 As String = lecteur_albums.GetValue(18).ToString()
             Dim perso3_1 As String = Replace(perso3, "è", "e")
             Dim perso3_2 As String = Replace(perso3_1, "é", "e")
             Dim perso3_3 As String = Replace(perso3_2, "à", "a")
@@ -282,8 +282,8 @@ Partial Public Class accueil
         aStreamWriter.WriteLine("----------")
         aStreamWriter.WriteLine("Serie - N - Titre")
 
-        Dim fournitures_reparation As OleDbDataReader
-        Dim invoiceCmd As OleDbCommand
+        Dim lecteur_albums As OleDbDataReader
+        Dim commande_albums As OleDbCommand
 
         Dim chemin_acces As String
         ' This resets the working directory so the relative Data Source resolves against the
@@ -292,25 +292,25 @@ Partial Public Class accueil
         chemin_acces = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source = .\Resources\Collection.mdb"
 
         monConnexion = New OleDbConnection(chemin_acces)
-        invoiceCmd = New OleDbCommand
+        commande_albums = New OleDbCommand
 
         monConnexion.Open()
 
-        invoiceCmd.Connection = monConnexion
+        commande_albums.Connection = monConnexion
 
         'Requete SQL
-        invoiceCmd.CommandText = "SELECT * FROM ALBUMS ORDER BY Série, Numero, Titre"
+        commande_albums.CommandText = "SELECT * FROM ALBUMS ORDER BY Série, Numero, Titre"
 
         'On "remplit" le lecteur à partir de la requête
-        fournitures_reparation = invoiceCmd.ExecuteReader()
+        lecteur_albums = commande_albums.ExecuteReader()
 
 
         ' Only the first three columns are read here, but each of them must still be non-NULL.
-        While (fournitures_reparation.Read())
+        While (lecteur_albums.Read())
 
             'On remplit la connexion
 
-            Dim serie As String = fournitures_reparation.GetValue(0)
+            Dim serie As String = lecteur_albums.GetValue(0)
             ' Only lowercase accents are replaced, as in the CSV export.
             Dim serie_1 As String = Replace(serie, "è", "e")
             Dim serie_2 As String = Replace(serie_1, "é", "e")
@@ -323,9 +323,9 @@ Partial Public Class accueil
             Dim serie_9 As String = Replace(serie_8, "ô", "o")
             Dim serie_10 As String = Replace(serie_9, "ù", "u")
 
-            Dim numero As String = fournitures_reparation.GetValue(1)
+            Dim numero As String = lecteur_albums.GetValue(1)
 
-            Dim titre As String = fournitures_reparation.GetValue(2)
+            Dim titre As String = lecteur_albums.GetValue(2)
             Dim titre_1 As String = Replace(titre, "è", "e")
             Dim titre_2 As String = Replace(titre_1, "é", "e")
             Dim titre_3 As String = Replace(titre_2, "à", "a")

@@ -9,7 +9,7 @@ Partial Public Class accueil
     ''' Runs after the user confirms a name in the save dialog. e.Cancel is never set, so the dialog
     ''' always closes and the export starts from scratch each time.
     ''' </summary>
-    Private Sub SaveFileDialog1_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles choose_emplacement_export_doc.FileOk
+    Private Sub choose_emplacement_export_doc_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles choose_emplacement_export_doc.FileOk
         'On récupère le nom du fichier à sauvegarder
         Dim dossierFichier As String = choose_emplacement_export_doc.FileName
 

@@ -3,7 +3,7 @@ Imports System.Data.OleDb
 Partial Public Class accueil
     Inherits System.Windows.Forms.Form
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub accueil_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.AUTEURSTableAdapter2.Fill(Me.DessDataSet.AUTEURS)
         Me.AUTEURSTableAdapter1.Fill(Me.DessinateursDataSet.AUTEURS)
         Me.PARATableAdapter.Fill(Me.ParaDataSet.PARA)

@@ -50,15 +50,15 @@ Partial Public Class accueil
         ' footer.
         While reader.Read
 
-            Dim titre, titretemp As String
+            Dim serie, serietemp As String
             Dim c, ctemp As String
 
             ' GetValue returns Object and is converted to String implicitly. A DBNull field fails
             ' that conversion and throws, leaving the output file partly written.
-            titretemp = reader.GetValue(0)
+            serietemp = reader.GetValue(0)
             ' VB Replace compares case-sensitively by default, so only the lowercase accented
             ' letters listed are candidates. Uppercase forms such as É pass through unchanged.
-            c = Replace(titretemp, "è", "e")
+            c = Replace(serietemp, "è", "e")
             c = Replace(c, "é", "e")
             c = Replace(c, "à", "a")
             c = Replace(c, "ê", "e")
@@ -67,9 +67,9 @@ Partial Public Class accueil
             c = Replace(c, "î", "i")
             ctemp = Replace(c, "ç", "c")
             c = Replace(ctemp, "ô", "o")
-            titre = Replace(c, "ù", "u")
+            serie = Replace(c, "ù", "u")
 
-            sw.WriteLine("<tr><td>" & EncodeHtml(titre) & "</td>")
+            sw.WriteLine("<tr><td>" & EncodeHtml(serie) & "</td>")
 
             Dim tome As String
             ' Numeric and date fields are converted with the current culture, so decimal
@@ -77,10 +77,10 @@ Partial Public Class accueil
             tome = reader.GetValue(1)
             sw.WriteLine("<td>" & tome & "</td>")
 
-            Dim art, arttemp As String
+            Dim titre, titretemp As String
             Dim ttemp, t As String
-            arttemp = reader.GetValue(2)
-            t = Replace(arttemp, "è", "e")
+            titretemp = reader.GetValue(2)
+            t = Replace(titretemp, "è", "e")
             t = Replace(t, "é", "e")
             t = Replace(t, "à", "a")
             t = Replace(t, "ê", "e")
@@ -88,9 +88,9 @@ Partial Public Class accueil
             t = Replace(t, "ï", "i")
             t = Replace(t, "î", "i")
             ttemp = Replace(t, "ç", "c")
-            art = Replace(ttemp, "ô", "o")
-            art = Replace(art, "ù", "u")
-            sw.WriteLine("<td>" & EncodeHtml(art) & "</td>")
+            titre = Replace(ttemp, "ô", "o")
+            titre = Replace(titre, "ù", "u")
+            sw.WriteLine("<td>" & EncodeHtml(titre) & "</td>")
 
             Dim scenar, scenartemp As String
             scenar = reader.GetValue(3)
@@ -181,8 +181,8 @@ Partial Public Class accueil
             u = Replace(vtemp, "ù", "u")
             sw.WriteLine("<td>" & EncodeHtml(u) & "</td>")
 
-            Dim p1 As String = reader.GetValue(12)
-            sw.WriteLine("<td>" & p1 & "</td>")
+            Dim planches As String = reader.GetValue(12)
+            sw.WriteLine("<td>" & planches & "</td>")
 
             Dim cote As String = reader.GetValue(13)
             sw.WriteLine("<td>" & cote & "</td>")
@@ -219,49 +219,49 @@ Partial Public Class accueil
 
             sw.WriteLine("<td>" & EncodeHtml(comms) & "</td>")
 
-            Dim p2, p2b, p2c, p2d As String
-            p2 = Convert.ToString(reader.GetValue(16))
-            p2d = Replace(p2, "è", "e")
-            p2d = Replace(p2d, "é", "e")
-            p2c = Replace(p2d, "à", "a")
-            p2d = Replace(p2c, "ê", "e")
-            p2c = Replace(p2d, "ë", "e")
-            p2c = Replace(p2c, "ï", "i")
-            p2d = Replace(p2c, "î", "i")
-            p2d = Replace(p2d, "ç", "c")
-            p2c = Replace(p2d, "ô", "o")
-            p2b = Replace(p2c, "ù", "u")
-            sw.WriteLine("<td>" & EncodeHtml(p2b) & "</td>")
+            Dim perso1, perso1b, perso1c, perso1d As String
+            perso1 = Convert.ToString(reader.GetValue(16))
+            perso1d = Replace(perso1, "è", "e")
+            perso1d = Replace(perso1d, "é", "e")
+            perso1c = Replace(perso1d, "à", "a")
+            perso1d = Replace(perso1c, "ê", "e")
+            perso1c = Replace(perso1d, "ë", "e")
+            perso1c = Replace(perso1c, "ï", "i")
+            perso1d = Replace(perso1c, "î", "i")
+            perso1d = Replace(perso1d, "ç", "c")
+            perso1c = Replace(perso1d, "ô", "o")
+            perso1b = Replace(perso1c, "ù", "u")
+            sw.WriteLine("<td>" & EncodeHtml(perso1b) & "</td>")
 
-            Dim pa1, pa1b, pa1c, pa1d As String
-            pa1 = Convert.ToString(reader.GetValue(17))
-            pa1d = Replace(pa1, "è", "e")
-            pa1d = Replace(pa1d, "é", "e")
-            pa1c = Replace(pa1d, "à", "a")
-            pa1d = Replace(pa1c, "ê", "e")
-            pa1c = Replace(pa1d, "ë", "e")
-            pa1c = Replace(pa1c, "ï", "i")
-            pa1d = Replace(pa1c, "î", "i")
-            pa1d = Replace(pa1d, "ç", "c")
-            pa1c = Replace(pa1d, "ô", "o")
-            pa1b = Replace(pa1c, "ù", "u")
+            Dim perso2, perso2b, perso2c, perso2d As String
+            perso2 = Convert.ToString(reader.GetValue(17))
+            perso2d = Replace(perso2, "è", "e")
+            perso2d = Replace(perso2d, "é", "e")
+            perso2c = Replace(perso2d, "à", "a")
+            perso2d = Replace(perso2c, "ê", "e")
+            perso2c = Replace(perso2d, "ë", "e")
+            perso2c = Replace(perso2c, "ï", "i")
+            perso2d = Replace(perso2c, "î", "i")
+            perso2d = Replace(perso2d, "ç", "c")
+            perso2c = Replace(perso2d, "ô", "o")
+            perso2b = Replace(perso2c, "ù", "u")
 
-            sw.WriteLine("<td>" & EncodeHtml(pa1b) & "</td>")
+            sw.WriteLine("<td>" & EncodeHtml(perso2b) & "</td>")
 
-            Dim pa2, pa2b, pa2c, pa2d As String
-            pa2 = Convert.ToString(reader.GetValue(18))
-            pa2d = Replace(pa2, "è", "e")
-            pa2d = Replace(pa2d, "é", "e")
-            pa2c = Replace(pa2d, "à", "a")
-            pa2d = Replace(pa2c, "ê", "e")
-            pa2c = Replace(pa2d, "ë", "e")
-            pa2c = Replace(pa2c, "ï", "i")
-            pa2d = Replace(pa2c, "î", "i")
-            pa2d = Replace(pa2d, "ç", "c")
-            pa2c = Replace(pa2d, "ô", "o")
-            pa2b = Replace(pa2c, "ù", "u")
+            Dim perso3, perso3b, perso3c, perso3d As String
+            perso3 = Convert.ToString(reader.GetValue(18))
+            perso3d = Replace(perso3, "è", "e")
+            perso3d = Replace(perso3d, "é", "e")
+            perso3c = Replace(perso3d, "à", "a")
+            perso3d = Replace(perso3c, "ê", "e")
+            perso3c = Replace(perso3d, "ë", "e")
+            perso3c = Replace(perso3c, "ï", "i")
+            perso3d = Replace(perso3c, "î", "i")
+            perso3d = Replace(perso3d, "ç", "c")
+            perso3c = Replace(perso3d, "ô", "o")
+            perso3b = Replace(perso3c, "ù", "u")
             ' This is the 19th cell, so the row is closed here.
-            sw.WriteLine("<td>" & EncodeHtml(pa2b) & "</td></tr>")
+            sw.WriteLine("<td>" & EncodeHtml(perso3b) & "</td></tr>")
         End While
         sw.WriteLine("</table><br><br>")
         ' Closing the connection also ends the open reader. Nothing reads from it after the loop.

@@ -4,15 +4,15 @@ Public Class create_autor
         Dim fan_nom As String = nom.Text
         ' Fields are checked in form order. The first empty one jumps to its message and exits, so
         ' later fields go unchecked.
-        If fan_nom = "" Then GoTo lol
+        If fan_nom = "" Then GoTo nom_manquant
         Dim fan_prenom As String = prenom.Text
-        If fan_prenom = "" Then GoTo lol1
+        If fan_prenom = "" Then GoTo prenom_manquant
         Dim fan_naif As String = naissance.Text
-        If fan_naif = "" Then GoTo lol2
+        If fan_naif = "" Then GoTo naissance_manquante
         Dim fan_death As String = décès.Text
-        If fan_death = "" Then GoTo lol3
+        If fan_death = "" Then GoTo deces_manquant
         Dim fan_etat As String = etat.Text
-        If fan_etat = "" Then GoTo lol4
+        If fan_etat = "" Then GoTo etat_manquant
 
 
         ' The relative path resolves against the process working directory.
@@ -40,19 +40,19 @@ Public Class create_autor
         Me.Hide()
 
 ' A successful save also falls through here, but every field is non-empty, so no message shows.
-lol:
+nom_manquant:
         If fan_nom = "" Then MsgBox("Vous devez entrer un nom!", MsgBoxStyle.Critical)
         Exit Sub
-lol1:
+prenom_manquant:
         If fan_prenom = "" Then MsgBox("Vous devez entrer un prenom! SI vous ne le connaissez pas, laissez <indeterminé>.", MsgBoxStyle.Critical)
         Exit Sub
-lol2:
+naissance_manquante:
         If fan_naif = "" Then MsgBox("Vous devez entrer une date de naissance pour cet auteur! Si vous ne le connaissez pas, laissez 01/01/9999.", MsgBoxStyle.Critical)
         Exit Sub
-lol3:
+deces_manquant:
         If fan_death = "" Then MsgBox("Vous devez entrer une date de décès! Si l'auteur est encore vivant, vous devez laisser 01/01/9999.", MsgBoxStyle.Critical)
         Exit Sub
-lol4:
+etat_manquant:
         If fan_etat = "" Then MsgBox("Erreur! Vous n'avez pas choisi d'état pour cet auteur!", MsgBoxStyle.Critical)
 
     End Sub

@@ -10,9 +10,8 @@ Partial Public Class accueil
 
     Private Sub choose_emplacement_export_html_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles choose_emplacement_export_html.FileOk
         Dim emplacement = choose_emplacement_export_html.FileName
-        Dim filename = emplacement
         ' FileMode.Create truncates an existing file of the same name rather than appending to it.
-        Dim fs As FileStream = New FileStream(filename, FileMode.Create, FileAccess.Write)
+        Dim fs As FileStream = New FileStream(emplacement, FileMode.Create, FileAccess.Write)
         ' A StreamWriter built on a stream without an explicit encoding writes UTF-8. The page
         ' declares that charset in a meta tag.
         Dim sw As StreamWriter = New StreamWriter(fs)

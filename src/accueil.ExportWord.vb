@@ -11,17 +11,16 @@ Partial Public Class accueil
     ''' </summary>
     Private Sub choose_emplacement_export_doc_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles choose_emplacement_export_doc.FileOk
         'On récupère le nom du fichier à sauvegarder
-        Dim dossierFichier As String = choose_emplacement_export_doc.FileName
+        Dim NomDuFichier As String = choose_emplacement_export_doc.FileName
 
         'Puis on enchaine par le fichier
-        Dim NomDuFichier As String = dossierFichier
 
         ' FileMode.Create empties an existing file of the same name or creates a new one. By the
         ' time this event fires, the user has already confirmed any overwrite in the dialog.
         Dim GenerateFile As FileStream = New FileStream(NomDuFichier, FileMode.Create, FileAccess.Write)
         ' Built on a Stream with no encoding given, the StreamWriter writes UTF-8 without a byte
         ' order mark. The page declares that charset in a meta tag.
-        Dim Writer As StreamWriter = New StreamWriter(CType(GenerateFile, Stream))
+        Dim Writer As StreamWriter = New StreamWriter(GenerateFile)
 
         'On ecrit au sein du fichier
         '   296 = HTML

@@ -138,13 +138,13 @@ Partial Public Class accueil
             macommande7.CommandText = "SELECT Lieu FROM LISTE WHERE Titre=?"
             macommande7.Parameters.AddWithValue("@Titre", If([case], ""))
             'Executer requete sql
-            perso1 = ChampTexte(macommande4.ExecuteScalar)
-            perso2 = ChampTexte(macommande5.ExecuteScalar())
-            Dim serie As String = ChampTexte(macommande.ExecuteScalar())
-            numero_albumliste = ChampTexte(macommande2.ExecuteScalar())
-            dateA = ChampTexte(macommande3.ExecuteScalar())
-            prix = ChampTexte(macommande6.ExecuteScalar())
-            lieu = ChampTexte(macommande7.ExecuteScalar())
+            perso1 = Convert.ToString(macommande4.ExecuteScalar)
+            perso2 = Convert.ToString(macommande5.ExecuteScalar())
+            Dim serie As String = Convert.ToString(macommande.ExecuteScalar())
+            numero_albumliste = Convert.ToString(macommande2.ExecuteScalar())
+            dateA = Convert.ToString(macommande3.ExecuteScalar())
+            prix = Convert.ToString(macommande6.ExecuteScalar())
+            lieu = Convert.ToString(macommande7.ExecuteScalar())
             maconnection.Close()
 
             'Output
@@ -175,11 +175,6 @@ Partial Public Class accueil
             liste_choose_lieu.Text = ""
         End If
     End Sub
-
-    Private Shared Function ChampTexte(ByVal valeur As Object) As String
-        If IsDBNull(valeur) Then Return ""
-        Return CStr(valeur)
-    End Function
 
     '##########################################################
     '##### Creer - Create Event

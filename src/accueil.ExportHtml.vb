@@ -68,7 +68,7 @@ Partial Public Class accueil
             c = Replace(ctemp, "ô", "o")
             serie = Replace(c, "ù", "u")
 
-            sw.WriteLine("<tr><td>" & EncodeHtml(serie) & "</td>")
+            sw.WriteLine("<tr><td>" & Net.WebUtility.HtmlEncode(serie) & "</td>")
 
             Dim tome As String
             ' Numeric and date fields are converted with the current culture, so decimal
@@ -89,7 +89,7 @@ Partial Public Class accueil
             ttemp = Replace(t, "ç", "c")
             titre = Replace(ttemp, "ô", "o")
             titre = Replace(titre, "ù", "u")
-            sw.WriteLine("<td>" & EncodeHtml(titre) & "</td>")
+            sw.WriteLine("<td>" & Net.WebUtility.HtmlEncode(titre) & "</td>")
 
             Dim scenar, scenartemp As String
             scenar = reader.GetValue(3)
@@ -103,7 +103,7 @@ Partial Public Class accueil
             scenar = Replace(scenar, "ç", "c")
             scenar = Replace(scenar, "ô", "o")
             scenar = Replace(scenar, "ù", "u")
-            sw.WriteLine("<td>" & EncodeHtml(scenar) & "</td>")
+            sw.WriteLine("<td>" & Net.WebUtility.HtmlEncode(scenar) & "</td>")
 
             Dim dessin, dessintemp As String
             Dim x, xtemp As String
@@ -118,14 +118,14 @@ Partial Public Class accueil
             xtemp = Replace(x, "ç", "c")
             x = Replace(xtemp, "ô", "o")
             dessin = Replace(x, "ù", "u")
-            sw.WriteLine("<td>" & EncodeHtml(dessin) & "</td>")
+            sw.WriteLine("<td>" & Net.WebUtility.HtmlEncode(dessin) & "</td>")
 
             Dim DL As String
             DL = reader.GetValue(5)
             sw.WriteLine("<td>" & DL & "</td>")
 
             Dim edit As String : edit = reader.GetValue(6)
-            sw.WriteLine("<td>" & EncodeHtml(edit) & "</td>")
+            sw.WriteLine("<td>" & Net.WebUtility.HtmlEncode(edit) & "</td>")
 
             Dim PA As String : PA = reader.GetValue(7)
             sw.WriteLine("<td>" & PA & "</td>")
@@ -145,7 +145,7 @@ Partial Public Class accueil
             Lieuz = Replace(Lieut, "ç", "c")
             Lieut = Replace(Lieuz, "ô", "o")
             Lieuz = Replace(Lieut, "ù", "u")
-            sw.WriteLine("<td>" & EncodeHtml(Lieuz) & "</td>")
+            sw.WriteLine("<td>" & Net.WebUtility.HtmlEncode(Lieuz) & "</td>")
 
             Dim edit_album As String : edit_album = reader.GetValue(10)
             Dim p_ar As String
@@ -162,7 +162,7 @@ Partial Public Class accueil
             p = Replace(p_ar, "ô", "o")
             p_ar = Replace(p, "ù", "u")
 
-            sw.WriteLine("<td>" & EncodeHtml(p_ar) & "</td>")
+            sw.WriteLine("<td>" & Net.WebUtility.HtmlEncode(p_ar) & "</td>")
 
             Dim v As String : v = reader.GetValue(11)
             Dim v_ar As String
@@ -178,7 +178,7 @@ Partial Public Class accueil
             v_ar = Replace(v_ar, "ç", "c")
             vtemp = Replace(v_ar, "ô", "o")
             u = Replace(vtemp, "ù", "u")
-            sw.WriteLine("<td>" & EncodeHtml(u) & "</td>")
+            sw.WriteLine("<td>" & Net.WebUtility.HtmlEncode(u) & "</td>")
 
             Dim planches As String = reader.GetValue(12)
             sw.WriteLine("<td>" & planches & "</td>")
@@ -200,7 +200,7 @@ Partial Public Class accueil
             styletemp = Replace(style_ar, "ô", "o")
             style = Replace(styletemp, "ù", "u")
 
-            sw.WriteLine("<td>" & EncodeHtml(style) & "</td>")
+            sw.WriteLine("<td>" & Net.WebUtility.HtmlEncode(style) & "</td>")
 
             Dim comms, comms_ar, comms_temp As String
             comms = Convert.ToString(reader.GetValue(15))
@@ -216,7 +216,7 @@ Partial Public Class accueil
             comms_temp = Replace(comms_ar, "ô", "o")
             comms = Replace(comms_temp, "ù", "u")
 
-            sw.WriteLine("<td>" & EncodeHtml(comms) & "</td>")
+            sw.WriteLine("<td>" & Net.WebUtility.HtmlEncode(comms) & "</td>")
 
             Dim perso1, perso1b, perso1c, perso1d As String
             perso1 = Convert.ToString(reader.GetValue(16))
@@ -230,7 +230,7 @@ Partial Public Class accueil
             perso1d = Replace(perso1d, "ç", "c")
             perso1c = Replace(perso1d, "ô", "o")
             perso1b = Replace(perso1c, "ù", "u")
-            sw.WriteLine("<td>" & EncodeHtml(perso1b) & "</td>")
+            sw.WriteLine("<td>" & Net.WebUtility.HtmlEncode(perso1b) & "</td>")
 
             Dim perso2, perso2b, perso2c, perso2d As String
             perso2 = Convert.ToString(reader.GetValue(17))
@@ -245,7 +245,7 @@ Partial Public Class accueil
             perso2c = Replace(perso2d, "ô", "o")
             perso2b = Replace(perso2c, "ù", "u")
 
-            sw.WriteLine("<td>" & EncodeHtml(perso2b) & "</td>")
+            sw.WriteLine("<td>" & Net.WebUtility.HtmlEncode(perso2b) & "</td>")
 
             Dim perso3, perso3b, perso3c, perso3d As String
             perso3 = Convert.ToString(reader.GetValue(18))
@@ -260,7 +260,7 @@ Partial Public Class accueil
             perso3c = Replace(perso3d, "ô", "o")
             perso3b = Replace(perso3c, "ù", "u")
             ' This is the 19th cell, so the row is closed here.
-            sw.WriteLine("<td>" & EncodeHtml(perso3b) & "</td></tr>")
+            sw.WriteLine("<td>" & Net.WebUtility.HtmlEncode(perso3b) & "</td></tr>")
         End While
         sw.WriteLine("</table><br><br>")
         ' Closing the connection also ends the open reader. Nothing reads from it after the loop.
@@ -285,10 +285,6 @@ Partial Public Class accueil
         End Try
 
     End Sub
-
-    Private Shared Function EncodeHtml(ByVal s As String) As String
-        Return Replace(Replace(Replace(Replace(s, "&", "&amp;"), "<", "&lt;"), ">", "&gt;"), """", "&quot;")
-    End Function
 
     Private Sub EnDocumentEXCELToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnDocumentEXCELToolStripMenuItem.Click
         ' The dialog's return value is not checked here. Any work happens in handlers attached to

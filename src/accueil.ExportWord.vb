@@ -97,7 +97,7 @@ Partial Public Class accueil
 
             ' This row opens here and is closed only by the last cell, so the 19 cells written per
             ' row must stay in step with the header.
-            Writer.WriteLine("<tr><td>" & EncodeHtml(remp9) & "</td>")
+            Writer.WriteLine("<tr><td>" & Net.WebUtility.HtmlEncode(remp9) & "</td>")
             Dim valeur2 As String
 
             ' The number column is written as read, with no letter replacement. Numbers and dates
@@ -128,7 +128,7 @@ Partial Public Class accueil
             remp13cat = Replace(remp5cat, "ç", "c")
             remp3cat = Replace(remp13cat, "ô", "o")
             remp10cat = Replace(remp3cat, "ù", "u")
-            Writer.WriteLine("<td>" & EncodeHtml(remp10cat) & "</td>") 'Titre
+            Writer.WriteLine("<td>" & Net.WebUtility.HtmlEncode(remp10cat) & "</td>") 'Titre
 
             Dim valeur4 As String
             Dim remp3g As String
@@ -148,7 +148,7 @@ Partial Public Class accueil
             remp5cat = Replace(remp8cat, "ç", "c")
             remp9cat = Replace(remp5cat, "ô", "o")
             remp10cat = Replace(remp9cat, "ù", "u")
-            Writer.WriteLine("<td>" & EncodeHtml(remp10cat) & "</td>") 'Scénariste
+            Writer.WriteLine("<td>" & Net.WebUtility.HtmlEncode(remp10cat) & "</td>") 'Scénariste
 
             Dim valeur5 As String
             Dim remp3N As String
@@ -168,7 +168,7 @@ Partial Public Class accueil
             remp5cat = Replace(remp8cat, "ç", "c")
             remp9cat = Replace(remp5cat, "ô", "o")
             remp10cat = Replace(remp9cat, "ù", "u")
-            Writer.WriteLine("<td>" & EncodeHtml(remp10cat) & "</td>") 'Dessinateur
+            Writer.WriteLine("<td>" & Net.WebUtility.HtmlEncode(remp10cat) & "</td>") 'Dessinateur
 
             ' DL, edition, purchase price and purchase date are copied without replacement, as are
             ' Planches and Cote further down.
@@ -178,7 +178,7 @@ Partial Public Class accueil
 
             Dim valeur7 As String
             valeur7 = request.GetValue(6)
-            Writer.WriteLine("<td>" & EncodeHtml(valeur7) & "</td>") 'Edition
+            Writer.WriteLine("<td>" & Net.WebUtility.HtmlEncode(valeur7) & "</td>") 'Edition
 
             Dim valeur8 As String
             valeur8 = request.GetValue(7)
@@ -200,7 +200,7 @@ Partial Public Class accueil
             Dim remp5ed0 As String = Replace(remp8ed, "ç", "c")
             Dim remp9ed As String = Replace(remp5ed0, "ô", "o")
             Dim remp10ed As String = Replace(remp9ed, "ù", "u")
-            Writer.WriteLine("<td>" & EncodeHtml(remp10ed) & "</td>") 'Lieu d'achat
+            Writer.WriteLine("<td>" & Net.WebUtility.HtmlEncode(remp10ed) & "</td>") 'Lieu d'achat
 
             Dim valeur11 As String
             valeur11 = request.GetValue(10)
@@ -214,7 +214,7 @@ Partial Public Class accueil
             Dim remp11cat0 As String = Replace(remp8cat0, "ç", "c")
             Dim remp9cat0 As String = Replace(remp11cat0, "ô", "o")
             Dim remp10cat0 As String = Replace(remp9cat0, "ù", "u")
-            Writer.WriteLine("<td>" & EncodeHtml(remp10cat0) & "</td>") 'Editeur
+            Writer.WriteLine("<td>" & Net.WebUtility.HtmlEncode(remp10cat0) & "</td>") 'Editeur
 
             Dim valeur12 As String
             Dim remp3S As String
@@ -234,7 +234,7 @@ Partial Public Class accueil
             remp5cat = Replace(remp8cat, "ç", "c")
             remp9cat = Replace(remp5cat, "ô", "o")
             remp10cat = Replace(remp9cat, "ù", "u")
-            Writer.WriteLine("<td>" & EncodeHtml(remp10cat) & "</td>") 'Collection
+            Writer.WriteLine("<td>" & Net.WebUtility.HtmlEncode(remp10cat) & "</td>") 'Collection
 
             Dim valeur13 As String
             valeur13 = request.GetValue(12)
@@ -262,7 +262,7 @@ Partial Public Class accueil
             remp5cat = Replace(remp8cat, "ç", "c")
             remp9cat = Replace(remp5cat, "ô", "o")
             remp10cat = Replace(remp9cat, "ù", "u")
-            Writer.WriteLine("<td>" & EncodeHtml(remp10cat) & "</td>")
+            Writer.WriteLine("<td>" & Net.WebUtility.HtmlEncode(remp10cat) & "</td>")
 
             Dim valeur16 As String
             Dim remp3v As String
@@ -282,7 +282,7 @@ Partial Public Class accueil
             remp5cat = Replace(remp8cat, "ç", "c")
             remp9cat = Replace(remp5cat, "ô", "o")
             remp10cat = Replace(remp9cat, "ù", "u")
-            Writer.WriteLine("<td>" & EncodeHtml(remp10cat) & "</td>")
+            Writer.WriteLine("<td>" & Net.WebUtility.HtmlEncode(remp10cat) & "</td>")
 
             Dim valeur17 As String
             Dim remp3w As String
@@ -302,7 +302,7 @@ Partial Public Class accueil
             remp5cat = Replace(remp8cat, "ç", "c")
             remp9cat = Replace(remp5cat, "ô", "o")
             remp10cat = Replace(remp9cat, "ù", "u")
-            Writer.WriteLine("<td>" & EncodeHtml(remp10cat) & "</td>")
+            Writer.WriteLine("<td>" & Net.WebUtility.HtmlEncode(remp10cat) & "</td>")
 
             Dim valeur18 As String
             Dim remp3x As String
@@ -322,7 +322,7 @@ Partial Public Class accueil
             remp5cat = Replace(remp8cat, "ç", "c")
             remp9cat = Replace(remp5cat, "ô", "o")
             remp10cat = Replace(remp9cat, "ù", "u")
-            Writer.WriteLine("<td>" & EncodeHtml(remp10cat) & "</td>")
+            Writer.WriteLine("<td>" & Net.WebUtility.HtmlEncode(remp10cat) & "</td>")
 
             Dim valeur19 As String
             Dim remp3y As String
@@ -342,7 +342,7 @@ Partial Public Class accueil
             remp5cat = Replace(remp8cat, "ç", "c")
             remp9cat = Replace(remp5cat, "ô", "o")
             remp10cat = Replace(remp9cat, "ù", "u")
-            Writer.WriteLine("<td>" & EncodeHtml(remp10cat) & "</td></tr>")
+            Writer.WriteLine("<td>" & Net.WebUtility.HtmlEncode(remp10cat) & "</td></tr>")
         End While
         Writer.WriteLine("</table><br><br>")
 

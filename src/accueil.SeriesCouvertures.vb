@@ -580,6 +580,12 @@ Partial Public Class accueil
             ' Execute command.
             ItemInserter.ExecuteNonQuery()
 
+            ' The albums name their series by its title, so they follow a renamed series.
+            Dim AlbumsRenamer As New OleDbCommand("UPDATE ALBUMS SET Série = ? WHERE Série = ?", ItemConnection)
+            AlbumsRenamer.Parameters.AddWithValue("?", TitreDeLaSerie)
+            AlbumsRenamer.Parameters.AddWithValue("?", If(TitreDeLaSerie2, ""))
+            AlbumsRenamer.ExecuteNonQuery()
+
             MsgBox("Série Modifiée!", MsgBoxStyle.Information)
 
             Dim TheNumberOfSeriesInBDD As New OleDbCommand
@@ -599,6 +605,7 @@ Partial Public Class accueil
             SERIESTableAdapter1.Update(Me.SeriesDataSet2)
             Me.SERIESTableAdapter1.Fill(Me.SeriesDataSet2.SERIES)
             view_series.Update()
+            Me.ALBUMSTableAdapter.Fill(Me.AlbumsDataSet.ALBUMS)
 
 
             modif_serie.Enabled = False

@@ -26,12 +26,15 @@ Public Class CollectionTabsTests
             UserSession.Pick(w.view_series, 0, "Astérix", 1)
             Assert.Equal({"", "False"}, {w.choose_titre_serie.Text, CStr(w.modif_serie.Enabled)})
 
+            session.Collection.Execute("INSERT INTO ALBUMS (Série, Titre) VALUES('Astérix', 'La Serpe d''or')")
             UserSession.Pick(w.view_series, 0, "Astérix", 0)
             w.choose_titre_serie.Text = "Astérix le Gaulois"
             w.serie_finie.Checked = True
             UserSession.Raise(w.modif_serie, "Click")
             Assert.Equal("Série Modifiée!", session.Messages.Last())
             Assert.Equal(True, session.Collection.Execute("SELECT Finie FROM SERIES WHERE Titre = 'Astérix le Gaulois'"))
+            UserSession.Pick(w.view_series, 0, "Astérix le Gaulois", 0)
+            Assert.Equal({"Albums de la série (1)", "Astérix le Gaulois"}, {w.Label13.Text, UserSession.Keys(w.view_collec, 0).Single()})
 
             UserSession.Pick(w.view_series, 0, "Les Tuniques bleues", 0)
             UserSession.Raise(w.supp_serie, "Click")

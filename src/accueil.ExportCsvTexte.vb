@@ -5,6 +5,12 @@ Imports System.IO
 Partial Public Class accueil
     Inherits System.Windows.Forms.Form
 
+    ' A value holding the separator, a quote or a line break goes between quotes, its quotes doubled.
+    Private Shared Function ChampCsv(ByVal valeur As String) As String
+        If valeur Is Nothing OrElse valeur.IndexOfAny(New Char() {";"c, """"c, ControlChars.Cr, ControlChars.Lf}) < 0 Then Return valeur
+        Return """" & Replace(valeur, """", """""") & """"
+    End Function
+
     'Vue d'ENSEMBLE
 
     Private Sub choose_emplacement_export_csv_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles choose_emplacement_export_csv.FileOk
@@ -23,8 +29,7 @@ Partial Public Class accueil
 
         ' The first line is a title, so a CSV reader finds the column names on the second line.
         aStreamWriter.WriteLine("Mes albums")
-        ' Values are written without quotes or escaping, so this header and the field order in the
-        ' WriteLine below must change together.
+        ' This header and the field order in the WriteLine below must change together.
         aStreamWriter.WriteLine("Serie;N;Titre;Scenariste;Dessinateur;DL;Edition;Prix Achat;Date Achat;Lieu Achat;Editeur;Collection;Planches;Cote;Style;" & _
         "Commentaires;Perso1;Perso2;Perso3")
 
@@ -222,7 +227,7 @@ Partial Public Class accueil
             Dim perso3_10 As String = Replace(perso3_9, "ù", "u")
 
             'On écrit dans le flux
-            aStreamWriter.WriteLine("" & serie_10 & ";" & numero & ";" & titre_10 & ";" & scenariste_10 & ";" & dessinateur_10 & ";" & dl & ";" & edition & ";" & prix_achat & ";" & date_achat & ";" & lieu_achat_10 & ";" & editeur_10 & ";" & collection_album_10 & ";" & planches & ";" & cote & ";" & style_10 & ";" & commentaires_10 & ";" & perso1_10 & ";" & perso2_10 & ";" & perso3_10 & "")
+            aStreamWriter.WriteLine("" & ChampCsv(serie_10) & ";" & ChampCsv(numero) & ";" & ChampCsv(titre_10) & ";" & ChampCsv(scenariste_10) & ";" & ChampCsv(dessinateur_10) & ";" & ChampCsv(dl) & ";" & ChampCsv(edition) & ";" & ChampCsv(prix_achat) & ";" & ChampCsv(date_achat) & ";" & ChampCsv(lieu_achat_10) & ";" & ChampCsv(editeur_10) & ";" & ChampCsv(collection_album_10) & ";" & ChampCsv(planches) & ";" & ChampCsv(cote) & ";" & ChampCsv(style_10) & ";" & ChampCsv(commentaires_10) & ";" & ChampCsv(perso1_10) & ";" & ChampCsv(perso2_10) & ";" & ChampCsv(perso3_10) & "")
 
         End While
 

@@ -31,12 +31,12 @@ Public Class ExportTests
     End Function
 
     Private Shared ReadOnly Header As String() = {"Serie", "N", "Titre", "Scenariste", "Dessinateur", "DL", "Edition", "Prix Achat", "Date Achat", "Lieu Achat", "Editeur", "Collection", "Planches", "Cote", "Style", "Commentaires", "Perso1", "Perso2", "Perso3"}
-    Private Shared ReadOnly Lotus As String() = {"Tintin", "5", "Le Lotus bleu", "Herge", "Herge", "01/01/1936", "EO", "12,5", "14/12/2025", "Bruxelles", "Casterman", "Tintin", "62", "20", "Aventure", "Tres bon etat", "a", "b", "c"}
+    Private Shared ReadOnly Lotus As String() = {"Tintin", "5", "Le Lotus bleu", "Herge", "Herge", "01/01/1936", "EO", "12,5", "14/12/2025", "Bruxelles", "Casterman", "Tintin", "62", "20", "Aventure", "Tres bon etat; complet", "a", "b", "c"}
     Private Shared ReadOnly Gaulois As String() = {"Asterix", "1", "Asterix le Gaulois", "Goscinny", "Uderzo", "01/10/1961", "REED", "8,75", "03/02/2024", "Paris", "Dargaud", "Pilote", "48", "10", "Humour", "", "", "", ""}
     Private Shared ReadOnly Noel As String() = {"Spirou", "2", "Un Noel ou le maitre danse", "Franquin", "Franquin", "01/01/1960", "EO", "10", "01/01/2024", "Gaite", "Dupuis", "Noel", "46", "15", "Humour", "", "", "", ""}
 
     Private Shared Sub FillCollection(c As TestCollection)
-        c.Execute("INSERT INTO ALBUMS VALUES('Tintin', 5, 'Le Lotus bleu', 'Hergé', 'Hergé', '01/01/1936', 'EO', '12,50', '14/12/2025', 'Bruxelles', 'Casterman', 'Tintin', 62, 20, 'Aventure', 'Très bon état', 'a', 'b', 'c', '')")
+        c.Execute("INSERT INTO ALBUMS VALUES('Tintin', 5, 'Le Lotus bleu', 'Hergé', 'Hergé', '01/01/1936', 'EO', '12,50', '14/12/2025', 'Bruxelles', 'Casterman', 'Tintin', 62, 20, 'Aventure', 'Très bon état; complet', 'a', 'b', 'c', '')")
         c.Execute("INSERT INTO ALBUMS VALUES('Asterix', 1, 'Asterix le Gaulois', 'Goscinny', 'Uderzo', '01/10/1961', 'REED', '8,75', '03/02/2024', 'Paris', 'Dargaud', 'Pilote', 48, 10, 'Humour', '', '', '', '', '')")
         c.Execute("INSERT INTO ALBUMS VALUES('Spirou', 2, 'Un Noël où le maître danse', 'Franquin', 'Franquin', '01/01/1960', 'EO', '10', '01/01/2024', 'Gaîté', 'Dupuis', 'Noël', 46, 15, 'Humour', NULL, NULL, NULL, NULL, '')")
     End Sub
@@ -59,7 +59,7 @@ Public Class ExportTests
             FillCollection(session.Collection)
             Dim w = session.Window
             Dim csv = Export(session, w.EnDocumentEXCELToolStripMenuItem, w.choose_emplacement_export_csv, "csv")
-            Assert.Equal({"Mes albums", String.Join(";", Header), String.Join(";", Gaulois), String.Join(";", Noel), String.Join(";", Lotus)}, csv.Take(5))
+            Assert.Equal({"Mes albums", String.Join(";", Header), String.Join(";", Gaulois), String.Join(";", Noel), String.Join(";", Lotus.Select(Function(c) If(c.Contains(";"), """" & c & """", c)))}, csv.Take(5))
             Assert.Equal("Exportation effectuée avec succès!", session.Messages.Last())
             Dim txt = Export(session, w.EnTEXTEBrutUniquementNTitresToolStripMenuItem, w.choose_emplacement_export_txt, "txt")
             Assert.Equal({"Mes albums", "----------", "Serie - N - Titre", "Asterix - 1 - Asterix le Gaulois", "Spirou - 2 - Un Noel ou le maitre danse", "Tintin - 5 - Le Lotus bleu", ""}, txt.Take(7))
